@@ -545,6 +545,36 @@ Partial Public Class DataSet1
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub qu_bedehkaranRowChangeEventHandler(ByVal sender As Object, ByVal e As qu_bedehkaranRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tbl_hazineRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_hazineRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tbl_vahed_haRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_vahed_haRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Tbl_cardexRowChangeEventHandler(ByVal sender As Object, ByVal e As Tbl_cardexRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tbl_heyat_modireRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_heyat_modireRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub variz_kolRowChangeEventHandler(ByVal sender As Object, ByVal e As variz_kolRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub hazine_haRowChangeEventHandler(ByVal sender As Object, ByVal e As hazine_haRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub Tbl_cardex1RowChangeEventHandler(ByVal sender As Object, ByVal e As Tbl_cardex1RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub cardex_kolRowChangeEventHandler(ByVal sender As Object, ByVal e As cardex_kolRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tbl_chkRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_chkRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

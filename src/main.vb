@@ -15,6 +15,74 @@ Partial Public Class main
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
 
+    Private Sub connect()
+        con = New OleDbConnection(connectiondb.con_str)
+    End Sub
+
+    Sub load_data()
+        Try
+            Dim ds As New DataSet
+            Dim cmd As New OleDbCommand
+            Dim da As New OleDbDataAdapter
+            connect()
+            cmd.CommandText = "SELECT * From tbl_sakhteman"
+            cmd.Connection = con
+            da.SelectCommand = cmd
+            con.Open()
+            da.Fill(ds, "tbl_sakhteman")
+            con.Close()
+            lbl_name_mojtame.Text = ds.Tables(0).Rows(0)("nam").ToString
+        Catch ex As Exception
+            MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The complex's balance as variz_bardasht totals it: the residents' payments and the rows of
+    ''' the complex's own account (vahed_id 999999), deposits minus withdrawals.
+    ''' </summary>
+    Sub mohasebe_mande()
+        Try
+            Dim ds As New DataSet
+            Dim cmd As New OleDbCommand
+            Dim da As New OleDbDataAdapter
+            connect()
+            cmd.CommandText = "SELECT Sum(Tbl_cardex.variz - Tbl_cardex.hazine) FROM Tbl_cardex WHERE (((Tbl_cardex.vahed_id)>0) AND ((Tbl_cardex.hazine)=0)) OR (((Tbl_cardex.vahed_id)=999999) AND ((Tbl_cardex.hazine)>=0) AND ((Tbl_cardex.variz)>=0))"
+            cmd.Connection = con
+            da.SelectCommand = cmd
+            con.Open()
+            da.Fill(ds, "Tbl_cardex")
+            con.Close()
+            Label2.Text = FormatNumber(Val(ds.Tables(0).Rows(0)(0).ToString), 0)
+        Catch ex As Exception
+            MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
+        End Try
+    End Sub
+
+    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim pc As New Globalization.PersianCalendar
+        lbl_date.Text = pc.GetYear(Now) & "/" & Format(pc.GetMonth(Now), "00") & "/" & Format(pc.GetDayOfMonth(Now), "00")
+        Try
+            Me.BackgroundImage = Image.FromFile(My.Settings.background)
+        Catch ex As Exception
+            Me.BackgroundImage = My.Resources.main_copy
+        End Try
+        load_data()
+        mohasebe_mande()
+    End Sub
+
+    ''' <summary>
+    ''' Copies data.mdb into the auto-backup folder, when one is set, and ends the program (its
+    ''' main form is the hidden login).
+    ''' </summary>
+    Private Sub main_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        Try
+            If My.Settings.masir <> "" Then IO.File.Copy(IO.Path.Combine(My.Application.Info.DirectoryPath, "data.mdb"), IO.Path.Combine(My.Settings.masir, Replace(lbl_date.Text, "/", "") & ".mdb"), True)
+        Catch ex As Exception
+        End Try
+        login.Close()
+    End Sub
+
     Private Sub Label9_Click(sender As Object, e As EventArgs)
         My.Settings.name = lbl_name_mojtame.Text
         My.Settings.tarikh = lbl_date.Text

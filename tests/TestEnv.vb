@@ -1,0 +1,75 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What every test shares: its own copy of data.mdb, the program's forms reset, and the message
+''' boxes the program shows closed by a timer and kept for the test to read.
+''' </summary>
+Public Module TestEnv
+    ''' <summary>The texts (message, then caption) of the message boxes closed during Answer.</summary>
+    Public Messages As New List(Of String)
+
+    ''' <summary>
+    ''' Closes every open form, makes a new data.mdb from data.sql in a temp folder and points
+    ''' |DataDirectory| at it. Returns the path of the new file.
+    ''' </summary>
+    Public Function FreshDb() As String
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "mojtame-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
+        Dim file As String = Path.Combine(dir, "data.mdb")
+        Using con As New SqliteConnection("Data Source=" & file)
+            con.Open()
+            Using cmd As New SqliteCommand(IO.File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data.sql")), con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Messages.Clear()
+        Return file
+    End Function
+
+    ''' <summary>Runs SQL on the test's data.mdb and returns the rows.</summary>
+    Public Function Rows(ByVal sql As String) As DataTable
+        Dim t As New DataTable
+        Using con As New SqliteConnection("Data Source=" & Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "data.mdb"))
+            con.Open()
+            Using cmd As New SqliteCommand(sql, con)
+                t.Load(cmd.ExecuteReader())
+            End Using
+        End Using
+        Return t
+    End Function
+
+    ''' <summary>
+    ''' Runs an action; each message box it opens is answered with the given result, and each
+    ''' InputBox with the given text.
+    ''' </summary>
+    Public Sub Answer(ByVal action As Action, Optional ByVal result As DialogResult = DialogResult.OK, Optional ByVal input As String = "")
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.GetType().Name = "MessageBoxForm" Then
+                                           Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                           Messages.Add(CStr(text?.GetValue(f)) & " | " & f.Text)
+                                           f.DialogResult = result
+                                       ElseIf f.GetType() Is GetType(Form) AndAlso f.Modal Then
+                                           f.Controls.OfType(Of TextBox).First().Text = input
+                                           f.DialogResult = DialogResult.OK
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+            Application.DoEvents()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+    End Sub
+End Module

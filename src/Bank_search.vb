@@ -100,6 +100,10 @@ Public Class bank_search
                 daramadha.lbl_bank_id.Text = DataGridView1.Item(0, i).Value
                 daramadha.lbl_bank_name.Text = DataGridView1.Item(1, i).Value
             End If
+            If pardakht_grp.Visible = True Then
+                pardakht_grp.lbl_bank_id.Text = DataGridView1.Item(0, i).Value
+                pardakht_grp.lbl_bank_name.Text = DataGridView1.Item(1, i).Value
+            End If
             ' Reached only when every assignment above succeeded; after an exception the dialog
             ' stays open for another choice.
             Me.Dispose()

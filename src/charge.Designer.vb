@@ -85,6 +85,7 @@ Partial Class charge
         '
         'Label4
         '
+        Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(619, 364)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(41, 18)
@@ -103,6 +104,7 @@ Partial Class charge
         '
         'Label6
         '
+        Me.Label6.AutoSize = True
         Me.Label6.Location = New System.Drawing.Point(619, 398)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(65, 18)

@@ -251,10 +251,10 @@ Partial Public Class main
                 .Title = "ذخیره فایل پشتیبان"
             End With
             ' The dialog result is not read. On cancel, FileName keeps the preset name, which has
-            ' no backslash, so the Like test takes the "no path" branch. A confirmed choice is a
-            ' full path and always contains one.
+            ' no directory separator, so the Like test takes the "no path" branch. A confirmed
+            ' choice is a full path and always contains one.
             save.ShowDialog()
-            If save.FileName Like "*\*" Then
+            If save.FileName Like "*" & IO.Path.DirectorySeparatorChar & "*" Then
                 ' Overwrites an existing file at the target. Any copy failure is caught below and
                 ' dropped without a message.
                 IO.File.Copy(My.Application.Info.DirectoryPath & "\data.mdb", save.FileName, True)
@@ -296,7 +296,7 @@ Partial Public Class main
             fld.ShowDialog()
             ' Cancelling leaves SelectedPath empty, which fails this test. Cancelling therefore
             ' clears the auto-backup path instead of keeping the old one.
-            If fld.SelectedPath Like "*\*" Then
+            If fld.SelectedPath Like "*" & IO.Path.DirectorySeparatorChar & "*" Then
                 My.Settings.masir = fld.SelectedPath
                 MessageBox.Show("مسیر فایل پشتیبان اتوماتیک ذخیره شد")
             Else

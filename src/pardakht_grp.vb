@@ -127,6 +127,11 @@ Public Class pardakht_grp
 
     End Sub
 
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        bank_search.Show()
+        bank_search.Focus()
+    End Sub
+
     Private Sub sabt(ByVal vahed_id As Integer)
 
         Try

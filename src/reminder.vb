@@ -57,7 +57,8 @@ Public Class reminder
     End Sub
 
     Private Sub btn_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click
-        If txt_mozoo.Text = "" Or txt_date_start.Text = "" Or txt_date_end.Text = "" Then
+        ' An empty masked date reads "    /  /" (the mask's literals), so the slashes are removed first.
+        If txt_mozoo.Text = "" Or Replace(txt_date_start.Text, "/", "").Trim = "" Or Replace(txt_date_end.Text, "/", "").Trim = "" Then
             MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
             Exit Sub
         End If

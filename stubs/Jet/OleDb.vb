@@ -7,6 +7,7 @@
 ' - Parameters bind by position: each distinct @name in the SQL is one parameter, numbered in order
 '   of first appearance; extra values are ignored, missing ones are an error.
 ' - Text values written into number columns become numbers (rounded for whole-number columns);
+'   text is read in the user's locale, digit separators allowed ("1,250,000"), as Jet reads it;
 '   text that is no number is a type mismatch.
 ' - The Jet SQL the program sends is turned into SQLite (see JetSql.Translate).
 ' - Fill gives numbers as numbers (Integer for whole-number columns, Double otherwise), text as String.
@@ -344,7 +345,7 @@ Namespace Global.System.Data.OleDb
             Dim number As Double
             If TypeOf value Is String Then
                 Dim s As String = CStr(value).Trim()
-                If Not Double.TryParse(s, NumberStyles.Float, Inv, number) Then Throw New InvalidOperationException("Data type mismatch in criteria expression.")
+                If Not Double.TryParse(s, NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.CurrentCulture, number) Then Throw New InvalidOperationException("Data type mismatch in criteria expression.")
             Else
                 number = Convert.ToDouble(value, Inv)
             End If

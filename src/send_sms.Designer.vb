@@ -101,7 +101,7 @@ Partial Class send_sms
         Me.lbl_p_number.Location = New System.Drawing.Point(76, 32)
         Me.lbl_p_number.Name = "lbl_p_number"
         Me.lbl_p_number.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lbl_p_number.Size = New System.Drawing.Size(162, 18)
+        Me.lbl_p_number.Size = New System.Drawing.Size(162, 21)
         Me.lbl_p_number.TabIndex = 40
         Me.lbl_p_number.Text = "1"
         Me.lbl_p_number.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -113,7 +113,7 @@ Partial Class send_sms
         Me.lbl_sharge.Location = New System.Drawing.Point(322, 32)
         Me.lbl_sharge.Name = "lbl_sharge"
         Me.lbl_sharge.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lbl_sharge.Size = New System.Drawing.Size(92, 18)
+        Me.lbl_sharge.Size = New System.Drawing.Size(92, 21)
         Me.lbl_sharge.TabIndex = 39
         Me.lbl_sharge.Text = "1"
         Me.lbl_sharge.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -125,7 +125,7 @@ Partial Class send_sms
         Me.lbl_panel_user.Location = New System.Drawing.Point(509, 31)
         Me.lbl_panel_user.Name = "lbl_panel_user"
         Me.lbl_panel_user.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lbl_panel_user.Size = New System.Drawing.Size(136, 18)
+        Me.lbl_panel_user.Size = New System.Drawing.Size(136, 21)
         Me.lbl_panel_user.TabIndex = 38
         Me.lbl_panel_user.Text = "1"
         Me.lbl_panel_user.TextAlign = System.Drawing.ContentAlignment.MiddleRight

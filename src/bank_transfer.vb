@@ -83,7 +83,6 @@ Public Class bank_transfer
         ' Setting the text fires lbl_mande's TextChanged handler, which groups the digits. Button3
         ' reads this formatted text back as the balance.
         lbl_mande.Text = sum
-        Label3.Text = Me.DataGridView1.RowCount
 
     End Sub
 

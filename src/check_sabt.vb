@@ -43,7 +43,7 @@ Public Class check_sabt
                 .Columns(3).HeaderText = "بانک"
                 .Columns(4).HeaderText = "مبلغ"
                 .Columns(5).HeaderText = "صادر کننده"
-                .Columns(6).HeaderText = "ئریافت کننده"
+                .Columns(6).HeaderText = "دریافت کننده"
                 .Columns(7).HeaderText = "توضیحات"
             End With
 

@@ -1,12 +1,12 @@
 Imports System.Data.OleDb
 Public Class eslah_kol
     Dim con As New OleDbConnection
+    Dim newConn As New DataSet
     Private Sub connect()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Sub load_data()
         Try
-            Dim newConn As New DataSet
             Dim newCmd As New OleDbCommand
             Dim adapter = New OleDbDataAdapter
             connect()

@@ -642,7 +642,7 @@ Public Class hazine_ha
                     ' vahed_id 999999 marks the building-level row rather than a unit.
                     cmd123.Parameters.Add("@vahed_id", OleDbType.WChar).Value = "999999"
                     cmd123.Parameters.Add("@sarfasl", OleDbType.WChar).Value = lbl_sarfasl.Text.ToString
-                    cmd123.Parameters.Add("@hazine", OleDbType.WChar).Value = txt_mablagh.Text.ToString
+                    cmd123.Parameters.Add("@hazine", OleDbType.WChar).Value = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "").ToString
                     cmd123.Parameters.Add("@variz", OleDbType.WChar).Value = "0"
                     cmd123.Parameters.Add("@tarikh", OleDbType.WChar).Value = txt_date.Text.ToString
                     cmd123.Parameters.Add("@tozihat", OleDbType.WChar).Value = "پرداخت از محل حق شارژ-" & lbl_sarfasl.Text & "-" & txt_tozihat.Text.ToString
@@ -700,7 +700,7 @@ Public Class hazine_ha
                     cmd12.Parameters.Clear()
                     cmd12.Parameters.Add("@vahed_id", OleDbType.WChar).Value = "999999"
                     cmd12.Parameters.Add("@sarfasl", OleDbType.WChar).Value = lbl_sarfasl.Text.ToString
-                    cmd12.Parameters.Add("@hazine", OleDbType.WChar).Value = txt_mablagh.Text.ToString
+                    cmd12.Parameters.Add("@hazine", OleDbType.WChar).Value = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "").ToString
                     cmd12.Parameters.Add("@variz", OleDbType.WChar).Value = "0"
                     cmd12.Parameters.Add("@tarikh", OleDbType.WChar).Value = txt_date.Text.ToString
                     cmd12.Parameters.Add("@tozihat", OleDbType.WChar).Value = lbl_sarfasl.Text & "-" & txt_tozihat.Text.ToString

@@ -428,6 +428,8 @@ Partial Public Class main
         ' creditors item. Callers that do not set it, such as Button3, open the form with whatever
         ' value was left last.
         rep_movaghat.Label2.Text = 0
+        rep_movaghat.Text = "لیست بدهکاران"
+        rep_movaghat.CheckBox1.Text = "فقط بدهکاری از تاریخ:"
         rep_movaghat.Show()
         rep_movaghat.Focus()
     End Sub
@@ -438,7 +440,7 @@ Partial Public Class main
         My.Settings.Save()
 
         ' Title and checkbox text are set on the same shared instance, so they stay on the form
-        ' after this item is used.
+        ' until the debtors item sets them back.
         rep_movaghat.Label2.Text = 1
         rep_movaghat.Text = "لیست بستانکاران"
         rep_movaghat.CheckBox1.Text = "فقط بستانکاری ازتاریخ:"

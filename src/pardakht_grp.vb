@@ -189,7 +189,7 @@ Public Class pardakht_grp
         ' Non-numeric input makes FormatNumber throw, and the empty Catch leaves the text as
         ' typed.
         Try
-            If txt_mablagh.Text <> "" Then
+            If txt_mablagh.Text <> "" And txt_mablagh.Text <> "0" Then
                 ' Setting Text raises TextChanged again, but reformatting already grouped text
                 ' gives the same text, so it stops. The caret is then moved back to the end.
                 txt_mablagh.Text = FormatNumber(CStr(txt_mablagh.Text), 0)
@@ -210,7 +210,7 @@ Public Class pardakht_grp
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         Try
-            If TextBox2.Text <> "" Then
+            If TextBox2.Text <> "" And TextBox2.Text <> "0" Then
                 TextBox2.Text = FormatNumber(CStr(TextBox2.Text), 0)
                 TextBox2.SelectionStart = TextBox2.TextLength
                 txt_mablagh.Text = 0

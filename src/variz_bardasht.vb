@@ -135,9 +135,7 @@ Public Class variz_bardasht
                 ' computed.
                 mande_bank.Show()
                 mande_bank.Hide()
-                ' This hands the control object itself to the balance form, not a copy of its
-                ' text.
-                mande_bank.lbl_bank_id = lbl_bank_id
+                mande_bank.lbl_bank_id.Text = lbl_bank_id.Text
                 mande_bank.lbl_bank_name.Text = lbl_bank_name.Text
                 mande_bank.load_mande_bank()
 
@@ -213,7 +211,7 @@ Public Class variz_bardasht
 
                     mande_bank.Show()
                     mande_bank.Hide()
-                    mande_bank.lbl_bank_id = lbl_bank_id
+                    mande_bank.lbl_bank_id.Text = lbl_bank_id.Text
                     mande_bank.lbl_bank_name.Text = lbl_bank_name.Text
                     mande_bank.load_mande_bank()
 

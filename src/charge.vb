@@ -113,10 +113,8 @@ Public Class charge
         DataGridView1.CommitEdit(DataGridViewDataErrorContexts.Commit)
         For i = 0 To DataGridView1.RowCount - 1
             If DataGridView1(0, i).Value = True Then
-                ' saheban stores the charge as typed, with its digit separators; both the Latin
-                ' and the Arabic comma are stripped, so "1,250,000" is stored as "1250000". A unit
-                ' without a charge gets no row.
-                Dim mablagh As String = Replace(Replace(DataGridView1(7, i).Value.ToString, ",", ""), "،", "")
+                ' A unit without a charge gets no row.
+                Dim mablagh As String = DataGridView1(7, i).Value.ToString
                 If mablagh <> "" And mablagh <> "0" Then
                     ' Column 1 is the hidden unit id.
                     sabt(DataGridView1(1, i).Value, mablagh)

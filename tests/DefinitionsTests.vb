@@ -7,18 +7,6 @@ Public Class DefinitionsTests
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType()}, Nothing).Invoke(target, New Object() {e})
     End Sub
 
-    ' A click or double-click (name: OnCellClick / OnCellDoubleClick) on a row of a grid.
-    Private Shared Sub Pick(ByVal grid As DataGridView, ByVal row As Integer, ByVal name As String)
-        grid.CurrentCell = grid.Rows(row).Cells(1)
-        Raise(grid, name, New DataGridViewCellEventArgs(1, row))
-    End Sub
-
-    Private Shared Function MainShown() As main
-        FreshDb()
-        MyProject.Forms.main.Show()
-        Return MyProject.Forms.main
-    End Function
-
     Private Shared Sub SignIn(ByVal pass As String)
         Dim login = MyProject.Forms.login
         login.Show()
@@ -62,7 +50,7 @@ Public Class DefinitionsTests
 
     <Fact>
     Public Sub Change_password_lets_the_new_password_in_and_not_the_old()
-        MainShown().ToolStripButton11.PerformClick()
+        ShowMain().ToolStripButton11.PerformClick()
         Dim form = MyProject.Forms.change_pass
         form.txt_pass.Text = "5678"
         form.txt_re_pass.Text = "5678"
@@ -78,7 +66,7 @@ Public Class DefinitionsTests
 
     <Fact>
     Public Sub Base_data_shows_and_saves_the_complex()
-        MainShown().ToolStripMenuItem27.PerformClick()
+        ShowMain().ToolStripMenuItem27.PerformClick()
         Dim form = MyProject.Forms.base_data
         Assert.Equal("مجتمع نمونه", form.TextBox1.Text)
         form.TextBox1.Text = "برج الف"
@@ -91,7 +79,7 @@ Public Class DefinitionsTests
 
     <Fact>
     Public Sub Saheban_adds_edits_and_deletes_a_unit()
-        MainShown().معرفیواحدهایمسکونیToolStripMenuItem.PerformClick()
+        ShowMain().معرفیواحدهایمسکونیToolStripMenuItem.PerformClick()
         Dim form = MyProject.Forms.saheban
         form.TextBox1.Text = "رضایی"
         form.TextBox4.Text = "A"
@@ -104,25 +92,25 @@ Public Class DefinitionsTests
         Assert.Equal({"رضایی", "A", "7", "120", "مستاجر", "1250000"}, r.ItemArray.Select(Function(v) v.ToString()))
         Assert.Equal(Color.Blue, form.DataGridView1.Rows(0).DefaultCellStyle.ForeColor)
 
-        Pick(form.DataGridView1, 0, "OnCellDoubleClick")
+        ClickCell(form.DataGridView1, 1, 0, True)
         Assert.Equal("1,250,000", form.txt_mablagh.Text)
         form.TextBox1.Text = "کریمی"
         Answer(Sub() form.btn_edit.PerformClick())
         Assert.Equal("کریمی", Rows("SELECT nam FROM tbl_vahed_ha").Rows(0)(0))
 
-        Pick(form.DataGridView1, 0, "OnCellDoubleClick")
+        ClickCell(form.DataGridView1, 1, 0, True)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Equal(0, Rows("SELECT * FROM tbl_vahed_ha").Rows.Count)
     End Sub
 
     <Fact>
     Public Sub Saheban_refuses_to_delete_a_unit_with_a_balance()
-        MainShown()
+        ShowMain()
         Rows("INSERT INTO tbl_vahed_ha (id, nam, block, tabaghe, vahed_no, masahat, tedad, op1, op2, noe_tamlik, vaziyat, mobile, tozihat, charge) VALUES (5, 'x', '-', 1, 1, 100, 2, 0, 0, 'مالک', 'پر', '', '', 0)")
         Rows("INSERT INTO Tbl_cardex (vahed_id, sarfasl, hazine, variz, tarikh) VALUES (5, 'شارژ', 300000, 100000, '1403/01/01')")
         Dim form = MyProject.Forms.saheban
         form.Show()
-        Pick(form.DataGridView1, 0, "OnCellDoubleClick")
+        ClickCell(form.DataGridView1, 1, 0, True)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Contains(Messages, Function(m) m.StartsWith("این واحد به دلیل داشتن مانده حساب قابل حذف نمی باشد"))
         Assert.Equal(1, Rows("SELECT * FROM tbl_vahed_ha").Rows.Count)
@@ -132,7 +120,7 @@ Public Class DefinitionsTests
 
     <Fact>
     Public Sub Sarfasl_adds_edits_and_deletes_a_heading()
-        MainShown().معرفیسرفصلهایشارژساختمانToolStripMenuItem1.PerformClick()
+        ShowMain().معرفیسرفصلهایشارژساختمانToolStripMenuItem1.PerformClick()
         Dim form = MyProject.Forms.sarfasl
         form.TextBox1.Text = "آسانسور"
         form.ComboBox2.SelectedIndex = 1
@@ -141,20 +129,20 @@ Public Class DefinitionsTests
         Dim r = Rows("SELECT sarfasl, taghsim, vahed, khali FROM tbl_sarfasl").Rows(0)
         Assert.Equal({"آسانسور", "تقسیم به تعداد واحد ها", "واحد های تملکی", "50"}, r.ItemArray.Select(Function(v) v.ToString()))
 
-        Pick(form.DataGridView1, 0, "OnCellDoubleClick")
+        ClickCell(form.DataGridView1, 1, 0, True)
         Assert.Equal(50D, form.NumericUpDown2.Value)
         form.TextBox1.Text = "نظافت"
         Answer(Sub() form.btn_edit.PerformClick())
         Assert.Equal("نظافت", Rows("SELECT sarfasl FROM tbl_sarfasl").Rows(0)(0))
 
-        Pick(form.DataGridView1, 0, "OnCellDoubleClick")
+        ClickCell(form.DataGridView1, 1, 0, True)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Equal(0, Rows("SELECT * FROM tbl_sarfasl").Rows.Count)
     End Sub
 
     <Fact>
     Public Sub Sarfasl_split_by_people_locks_the_empty_share_and_direct_withdrawal_also_the_scope()
-        MainShown()
+        ShowMain()
         Dim form = MyProject.Forms.sarfasl
         form.Show()
         form.ComboBox2.SelectedIndex = 2
@@ -172,7 +160,7 @@ Public Class DefinitionsTests
 
     <Fact>
     Public Sub Heyat_modire_adds_edits_and_deletes_a_member()
-        MainShown().ToolStripMenuItem18.PerformClick()
+        ShowMain().ToolStripMenuItem18.PerformClick()
         Dim form = MyProject.Forms.heyat_modire
         form.txt_name.Text = "حسینی"
         form.Combo_tahsilat.Text = "لیسانس"
@@ -182,20 +170,20 @@ Public Class DefinitionsTests
         Dim r = Rows("SELECT nam, tahsilat, sen, phone FROM tbl_heyat_modire").Rows(0)
         Assert.Equal({"حسینی", "لیسانس", "45", "0912"}, r.ItemArray.Select(Function(v) v.ToString()))
 
-        Pick(form.DataGridView1, 0, "OnCellClick")
+        ClickCell(form.DataGridView1, 1, 0)
         Assert.Equal("حسینی", form.txt_name.Text)
         form.txt_sen.Text = "46"
         Answer(Sub() form.Button1.PerformClick())
         Assert.Equal("46", Rows("SELECT sen FROM tbl_heyat_modire").Rows(0)(0))
 
-        Pick(form.DataGridView1, 0, "OnCellClick")
+        ClickCell(form.DataGridView1, 1, 0)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Equal(0, Rows("SELECT * FROM tbl_heyat_modire").Rows.Count)
     End Sub
 
     <Fact>
     Public Sub Jalasat_keeps_a_meeting_with_its_minutes()
-        Dim main = MainShown()
+        Dim main = ShowMain()
         main.ToolStripButton1.PerformClick()
         Dim form = MyProject.Forms.jalasat
         Assert.Equal(main.lbl_date.Text, form.txt_date.Text)
@@ -204,20 +192,20 @@ Public Class DefinitionsTests
         Answer(Sub() form.btn_save.PerformClick())
         Assert.Equal({main.lbl_date.Text, "مجمع سالانه", "تصمیم: رنگ آمیزی"}, Rows("SELECT tarikh, tozih, soratjalse FROM tbl_jalasat").Rows(0).ItemArray)
 
-        Pick(form.DataGridView1, 0, "OnCellDoubleClick")
+        ClickCell(form.DataGridView1, 1, 0, True)
         Assert.Equal("تصمیم: رنگ آمیزی", form.RichTextBox1.Text)
         form.RichTextBox1.Text = "تصمیم: تعمیر"
         Answer(Sub() form.btn_edit.PerformClick())
         Assert.Equal("تصمیم: تعمیر", Rows("SELECT soratjalse FROM tbl_jalasat").Rows(0)(0))
 
-        Pick(form.DataGridView1, 0, "OnCellDoubleClick")
+        ClickCell(form.DataGridView1, 1, 0, True)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Equal(0, Rows("SELECT * FROM tbl_jalasat").Rows.Count)
     End Sub
 
     <Fact>
     Public Sub Reminder_adds_colours_overdue_rows_and_deletes()
-        MainShown().ToolStripButton2.PerformClick()
+        ShowMain().ToolStripButton2.PerformClick()
         Dim form = MyProject.Forms.reminder
         For Each d In {"1390/01/01", "1499/12/29"}
             form.txt_mozoo.Text = "بیمه " & d
@@ -229,14 +217,14 @@ Public Class DefinitionsTests
         Assert.Equal("1499/12/29", form.DataGridView1.Item(3, 0).Value)
         Assert.Equal({Color.GreenYellow, Color.LightSalmon}, {form.DataGridView1.Rows(0).DefaultCellStyle.BackColor, form.DataGridView1.Rows(1).DefaultCellStyle.BackColor})
 
-        Pick(form.DataGridView1, 1, "OnCellClick")
+        ClickCell(form.DataGridView1, 1, 1)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Equal("1499/12/29", Assert.Single(Rows("SELECT date_end FROM tbl_reminder").Rows.Cast(Of DataRow)())(0))
     End Sub
 
     <Fact>
     Public Sub Reminder_wants_every_field_and_warns_when_the_end_is_before_the_start()
-        MainShown()
+        ShowMain()
         Dim form = MyProject.Forms.reminder
         form.Show()
         form.txt_mozoo.Text = "بیمه"

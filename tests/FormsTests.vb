@@ -1,24 +1,11 @@
-Imports System.Reflection
 Imports mojtame.My
 
 Public Class FormsTests
     Private Const Incomplete As String = "لطفا اطلاعات  را بصورت کامل وارد نمایید | هشدار"
 
-    ' A user's click on a grid row: the row becomes current and the grid raises its click event.
-    Private Shared Sub ClickRow(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(1)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(1, row)})
-    End Sub
-
-    Private Shared Function MainShown() As main
-        FreshDb()
-        MyProject.Forms.main.Show()
-        Return MyProject.Forms.main
-    End Function
-
     <Fact>
     Public Sub Banks_adds_edits_and_deletes_an_account_and_bank_search_lists_it()
-        Dim main = MainShown()
+        Dim main = ShowMain()
         main.ToolStripMenuItem19.PerformClick()
         Dim form = MyProject.Forms.banks
         form.txt_bank_name.Text = "ملت"
@@ -31,19 +18,19 @@ Public Class FormsTests
         Dim listed = MyProject.Forms.bank_search.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value & " " & r.Cells(2).Value)
         Assert.Equal({"صندوق -", "ملت 123-45"}, listed)
 
-        ClickRow(form.DataGridView1, 1)
+        ClickCell(form.DataGridView1, 1, 1)
         form.txt_bank_name.Text = "ملی"
         Answer(Sub() form.btn_edit.PerformClick())
         Assert.Equal("ملی", Rows("SELECT bank_name FROM tbl_bank_name WHERE id = 2").Rows(0)(0))
 
-        ClickRow(form.DataGridView1, 1)
+        ClickCell(form.DataGridView1, 1, 1)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Equal(1, Rows("SELECT * FROM tbl_bank_name").Rows.Count)
     End Sub
 
     <Fact>
     Public Sub Charge_records_the_chosen_units_charge_as_a_debt_that_pardakht_shows()
-        Dim main = MainShown()
+        Dim main = ShowMain()
         Rows("INSERT INTO tbl_vahed_ha (id, nam, block, tabaghe, vahed_no, noe_tamlik, tozihat, charge) VALUES (1, 'الف', 'A', 1, 1, 'مالک', '-', 500000), (2, 'ب', 'A', 1, 2, 'مالک', '-', 700000), (3, 'ج', 'A', 2, 3, 'مالک', '-', NULL)")
         main.ToolStripMenuItem6.PerformClick()
         Dim form = MyProject.Forms.charge
@@ -56,7 +43,7 @@ Public Class FormsTests
 
         main.ToolStripMenuItem4.PerformClick()
         MyProject.Forms.pardakht.Button1.PerformClick()
-        ClickRow(MyProject.Forms.vahed_search.DataGridView1, 0)
+        ClickCell(MyProject.Forms.vahed_search.DataGridView1, 1, 0)
         Dim ledger = MyProject.Forms.pardakht.DataGridView1
         Assert.Equal(500000, CInt(Assert.Single(ledger.Rows.Cast(Of DataGridViewRow)).Cells(3).Value))
         Assert.Equal("-500,000", MyProject.Forms.pardakht.lbl_s_vaziyat.Text)
@@ -70,7 +57,7 @@ Public Class FormsTests
             settings.sms_panel = "1"
             ' send_sms asks the service for the credit on load: a closed local port keeps it offline.
             settings("mojtame_WebReference_Send") = "http://127.0.0.1:1/"
-            Dim main = MainShown()
+            Dim main = ShowMain()
             main.ToolStripMenuItem26.PerformClick()
             Dim form = MyProject.Forms.sms_setting
             Assert.True(form.RadioButton1.Checked)
@@ -94,7 +81,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub About_update_software_and_add_users_show_the_version_and_the_copys_state()
-        Dim main = MainShown()
+        Dim main = ShowMain()
         main.ToolStripMenuItem23.PerformClick()
         Assert.Equal("نسخه " & main.lbl_up.Text, MyProject.Forms.about.lbl_version.Text)
         main.ToolStripButton13.PerformClick()
@@ -129,7 +116,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub Banks_and_sms_setting_refuse_an_empty_field()
-        Dim main = MainShown()
+        Dim main = ShowMain()
         main.ToolStripMenuItem19.PerformClick()
         MyProject.Forms.banks.txt_bank_name.Text = "ملت"
         Answer(Sub() MyProject.Forms.banks.btn_save.PerformClick())

@@ -25,12 +25,6 @@ Public Class MainTests
         timer.Dispose()
     End Sub
 
-    ''' <summary>The user's click on a grid cell.</summary>
-    Private Sub ClickCell(grid As DataGridView, col As Integer, row As Integer, Optional twice As Boolean = False)
-        grid.CurrentCell = grid(col, row)
-        GetType(DataGridView).GetMethod(If(twice, "OnCellDoubleClick", "OnCellClick"), BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
-
     <Fact>
     Public Sub Backup_copies_data_mdb_restore_brings_it_back_and_the_auto_backup_folder_is_kept()
         ' Backup and restore copy data.mdb of the program's folder: the test's database goes there.

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports mojtame.My
 
 ''' <summary>
@@ -8,17 +7,13 @@ Imports mojtame.My
 Public Class Money2Tests
     ''' <summary>A fresh data.mdb with two units and a second bank account; main shown.</summary>
     Private Function Main() As mojtame.main
-        FreshDb()
-        Rows("INSERT INTO tbl_vahed_ha (nam, tabaghe, vahed_no, tozihat, noe_tamlik, block) VALUES ('علی', 1, 1, '-', 'مالک', 'A'), ('رضا', 2, 2, '-', 'مالک', 'A')")
-        Rows("INSERT INTO tbl_bank_name (bank_name, bank_hesab_no) VALUES ('ملت', '123')")
-        MyProject.Forms.main.Show()
-        Return MyProject.Forms.main
+        Return ShowMain("INSERT INTO tbl_vahed_ha (nam, tabaghe, vahed_no, tozihat, noe_tamlik, block) VALUES ('علی', 1, 1, '-', 'مالک', 'A'), ('رضا', 2, 2, '-', 'مالک', 'A');" &
+                        "INSERT INTO tbl_bank_name (bank_name, bank_hesab_no) VALUES ('ملت', '123')")
     End Function
 
     ''' <summary>The user's click (or double-click) on a row of a grid.</summary>
     Private Sub ClickRow(grid As DataGridView, row As Integer, Optional twice As Boolean = False)
-        grid.CurrentCell = grid.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-        GetType(DataGridView).GetMethod(If(twice, "OnCellDoubleClick", "OnCellClick"), BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, row)})
+        ClickCell(grid, grid.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible).ColumnIndex, row, twice)
     End Sub
 
     Private Function Count(grid As DataGridView) As Integer

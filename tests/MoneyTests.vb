@@ -3,21 +3,10 @@ Imports mojtame.My
 Public Class MoneyTests
     ' A fresh data.mdb with three units and a second account, and main open as after sign-in.
     Private Shared Function OpenMain() As mojtame.main
-        FreshDb()
-        Rows("INSERT INTO tbl_vahed_ha (nam, tabaghe, vahed_no, masahat, tedad, op1, op2, noe_tamlik, vaziyat, mobile, tozihat, charge, block) VALUES " &
-             "('علی', 1, 1, 100, 2, 1, 0, 'مالک', 'پر', '', '', 0, 'A'), ('رضا', 1, 2, 50, 3, 0, 1, 'مستاجر', 'پر', '', '', 0, 'A'), ('حسن', 2, 3, 80, 0, 1, 3, 'مالک', 'خالی', '', '', 0, 'B')")
-        Rows("INSERT INTO tbl_bank_name (bank_name, bank_hesab_no) VALUES ('ملت', '123')")
-        Dim m = MyProject.Forms.main
-        m.Show()
-        Return m
+        Return ShowMain("INSERT INTO tbl_vahed_ha (nam, tabaghe, vahed_no, masahat, tedad, op1, op2, noe_tamlik, vaziyat, mobile, tozihat, charge, block) VALUES " &
+             "('علی', 1, 1, 100, 2, 1, 0, 'مالک', 'پر', '', '', 0, 'A'), ('رضا', 1, 2, 50, 3, 0, 1, 'مستاجر', 'پر', '', '', 0, 'A'), ('حسن', 2, 3, 80, 0, 1, 3, 'مالک', 'خالی', '', '', 0, 'B');" &
+             "INSERT INTO tbl_bank_name (bank_name, bank_hesab_no) VALUES ('ملت', '123')")
     End Function
-
-    ' A user's click (or double-click) on a grid cell.
-    Private Shared Sub ClickCell(grid As DataGridView, col As Integer, row As Integer, Optional twice As Boolean = False)
-        grid.CurrentCell = grid(col, row)
-        Dim name As String = If(twice, "OnCellDoubleClick", "OnCellClick")
-        GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
 
     <Fact>
     Public Sub Pardakht_records_a_payment_edits_its_note_and_deletes_it()

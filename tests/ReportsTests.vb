@@ -15,12 +15,10 @@ Public Class ReportsTests
     End Property
 
     Private Shared Sub Seed(Optional ByVal more As String = "")
-        FreshDb()
-        Rows("INSERT INTO tbl_vahed_ha (id, nam, tabaghe, vahed_no, masahat, tedad, noe_tamlik, vaziyat, tozihat, block) VALUES (1, 'علی', 1, 1, 100, 3, 'مالک', 'پر', '', 'A'), (2, 'رضا', 2, 2, 120, 4, 'مستاجر', 'پر', '', 'B');" &
+        ShowMain("INSERT INTO tbl_vahed_ha (id, nam, tabaghe, vahed_no, masahat, tedad, noe_tamlik, vaziyat, tozihat, block) VALUES (1, 'علی', 1, 1, 100, 3, 'مالک', 'پر', '', 'A'), (2, 'رضا', 2, 2, 120, 4, 'مستاجر', 'پر', '', 'B');" &
              "INSERT INTO Tbl_cardex (vahed_id, sarfasl, hazine, variz, tarikh, tozihat, sh_fish, tbl_bank_name_id, TIM) VALUES (999999, 'آب', 1000, 0, '1402/01/05', '', '', 1, 'T1'), (1, 'آب', 400, 0, '1402/01/05', '', '', 0, 'T1'), (2, 'آب', 600, 0, '1402/01/05', '', '', 0, 'T1')," &
              " (1, 'پرداخت', 0, 300, '1402/01/10', 'رسید', '55', 1, ''), (2, 'پرداخت', 0, 900, '1402/02/10', '', '', 1, ''), (999999, 'اجاره', 0, 900, '1402/01/11', '', '', 1, ''), (999999, 'انتقال حساب بانکی', 0, 50, '1402/01/11', '', '', 1, '');" &
              "INSERT INTO tbl_hazine (sarfasl, tarikh, mablagh, tozihat, sh_fish, TIM) VALUES ('آب', '1402/01/05', 1000, 'قبض', '', 'T1'), ('آب', '1402/01/20', 500, '', '', 'T2'), ('برق', '1402/03/01', 700, '', '', 'T3');" & more)
-        F.main.Show()
     End Sub
 
     ' A click on a menu item or button; a message box it opens is answered and kept in Messages.
@@ -30,8 +28,7 @@ Public Class ReportsTests
 
     ' A click on a row of a picker grid.
     Private Shared Sub Pick(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Item(1, row)
-        Answer(Sub() GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row)}))
+        Answer(Sub() ClickCell(grid, 1, row))
     End Sub
 
     ' Types a date range (month 1 unless given) and clicks the form's show button.

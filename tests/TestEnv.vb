@@ -33,6 +33,20 @@ Public Module TestEnv
         Return file
     End Function
 
+    ''' <summary>A fresh data.mdb (with the rows the SQL adds, if any) and main shown as after sign-in.</summary>
+    Public Function ShowMain(Optional ByVal seed As String = "") As main
+        FreshDb()
+        If seed <> "" Then Rows(seed)
+        mojtame.My.MyProject.Forms.main.Show()
+        Return mojtame.My.MyProject.Forms.main
+    End Function
+
+    ''' <summary>The user's click (or double-click) on a cell of a grid: the cell becomes current and the grid raises its event.</summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer, Optional ByVal twice As Boolean = False)
+        grid.CurrentCell = grid(col, row)
+        GetType(DataGridView).GetMethod(If(twice, "OnCellDoubleClick", "OnCellClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
+    End Sub
+
     ''' <summary>Runs SQL on the test's data.mdb and returns the rows.</summary>
     Public Function Rows(ByVal sql As String) As DataTable
         Dim t As New DataTable

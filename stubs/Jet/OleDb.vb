@@ -83,12 +83,6 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        Public ReadOnly Property State As ConnectionState
-            Get
-                Return If(Sqlite Is Nothing, ConnectionState.Closed, ConnectionState.Open)
-            End Get
-        End Property
-
         Public Sub Open()
             If Sqlite IsNot Nothing Then Throw New InvalidOperationException("The connection was not closed. The connection's current state is open.")
             Dim file As String = DataSourcePath()
@@ -171,14 +165,6 @@ Namespace Global.System.Data.OleDb
         Public Sub New(selectCommand As OleDbCommand)
             Me.SelectCommand = selectCommand
         End Sub
-
-        Public Sub New(selectCommandText As String, selectConnection As OleDbConnection)
-            SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
-        End Sub
-
-        Public Function Fill(dataSet As DataSet) As Integer
-            Return Fill(dataSet, "Table")
-        End Function
 
         Public Function Fill(dataSet As DataSet, srcTable As String) As Integer
             If Not dataSet.Tables.Contains(srcTable) Then dataSet.Tables.Add(srcTable)

@@ -613,7 +613,7 @@ Partial Public Class main
         mande_bank.Focus()
     End Sub
 
-    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         Process.Start(My.Application.Info.DirectoryPath & "\learning.pdf")
     End Sub
 End Class

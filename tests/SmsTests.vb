@@ -10,7 +10,8 @@ Imports mojtame.My
 Public Class SmsTests
     Implements IDisposable
 
-    Private ReadOnly gateway As Process
+    ' System's Process, reached through its type: the program's own Process (stubs/Opener) shares its name.
+    Private ReadOnly gateway As Object
     Private ReadOnly outbox As String
     Private ReadOnly panel As String = MySettings.Default.sms_panel
 
@@ -20,7 +21,7 @@ Public Class SmsTests
         l.Start()
         Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
         l.Stop()
-        gateway = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sms-gateway.exe") & """ " & port & " u p 100 """ & outbox & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        gateway = GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sms-gateway.exe") & """ " & port & " u p 100 """ & outbox & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}})
         gateway.StandardOutput.ReadLine() ' "sms-gateway listening on ..." once it listens
         MySettings.Default("mojtame_fara_api_Send") = "http://127.0.0.1:" & port & "/post/send.asmx"
         MySettings.Default("mojtame_WebReference_Send") = "http://127.0.0.1:" & port & "/webservice/send.php"

@@ -250,8 +250,8 @@ Public Class jalasat
         Try
             ' This overwrites the same file every time. Process.Start then opens it with the
             ' program registered for .rtf files.
-            RichTextBox1.SaveFile("c:\11.rtf")
-            Process.Start("c:\11.rtf")
+            RichTextBox1.SaveFile(My.Application.Info.DirectoryPath & "\11.rtf")
+            Process.Start(My.Application.Info.DirectoryPath & "\11.rtf")
         Catch ex As Exception
 
         End Try

@@ -204,6 +204,22 @@ Public Class DefinitionsTests
     End Sub
 
     <Fact>
+    Public Sub Jalasat_writes_the_loaded_minutes_to_11_rtf_beside_the_program_and_hands_it_to_the_opener()
+        ShowMain("INSERT INTO tbl_jalasat (tarikh, tozih, soratjalse) VALUES ('1405/01/01', 'مجمع', 'Paint the hall' || char(10) || 'Fix the lift')").ToolStripButton1.PerformClick()
+        Dim form = MyProject.Forms.jalasat
+        ClickCell(form.DataGridView1, 1, 0, True)
+        Dim file = IO.Path.Combine(MyProject.Application.Info.DirectoryPath, "11.rtf")
+        IO.File.Delete(file)
+        Assert.Equal(file, Opened(Sub() form.Button1.PerformClick()))
+        Dim rtf = IO.File.ReadAllText(file)
+        Assert.StartsWith("{\rtf", rtf)
+        Using box As New RichTextBox
+            box.LoadFile(file)
+            Assert.Equal("Paint the hall" & vbLf & "Fix the lift", box.Text.TrimEnd())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Reminder_adds_colours_overdue_rows_and_deletes()
         ShowMain().ToolStripButton2.PerformClick()
         Dim form = MyProject.Forms.reminder

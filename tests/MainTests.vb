@@ -120,25 +120,8 @@ Public Class MainTests
 
     <Fact>
     Public Sub Help_item_hands_learning_pdf_beside_the_program_to_the_opener_and_main_stays()
-        ' A test-made xdg-open, first on PATH, records what it is given.
-        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
-        Dim opener = Path.Combine(dir, "xdg-open")
-        File.WriteAllText(opener, "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > """ & dir & "/got.tmp"" && mv """ & dir & "/got.tmp"" """ & dir & "/got""" & vbLf)
-        Shell("chmod +x " & opener, , True)
-        Dim path0 = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", dir & ":" & path0)
-        Try
-            Dim main = ShowMain()
-            main.ToolStripMenuItem25.PerformClick()
-            Dim got = Path.Combine(dir, "got")
-            For i = 1 To 100
-                If File.Exists(got) Then Exit For
-                Threading.Thread.Sleep(100)
-            Next
-            Assert.Equal(Path.Combine(MyProject.Application.Info.DirectoryPath, "learning.pdf"), File.ReadAllText(got))
-            Assert.True(main.Visible)
-        Finally
-            Environment.SetEnvironmentVariable("PATH", path0)
-        End Try
+        Dim main = ShowMain()
+        Assert.Equal(Path.Combine(MyProject.Application.Info.DirectoryPath, "learning.pdf"), Opened(Sub() main.ToolStripMenuItem25.PerformClick()))
+        Assert.True(main.Visible)
     End Sub
 End Class

@@ -60,6 +60,30 @@ Public Module TestEnv
     End Function
 
     ''' <summary>
+    ''' Runs an action with a test-made xdg-open first on PATH and returns what the action handed to
+    ''' it (the file or address), or Nothing when it handed it nothing within ten seconds.
+    ''' </summary>
+    Public Function Opened(ByVal action As Action) As String
+        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Dim opener = Path.Combine(dir, "xdg-open")
+        File.WriteAllText(opener, "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > """ & dir & "/got.tmp"" && mv """ & dir & "/got.tmp"" """ & dir & "/got""" & vbLf)
+        Shell("chmod +x " & opener, , True)
+        Dim path0 = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & path0)
+        Try
+            action()
+            Dim got = Path.Combine(dir, "got")
+            For i = 1 To 100
+                If File.Exists(got) Then Return File.ReadAllText(got)
+                Threading.Thread.Sleep(100)
+            Next
+            Return Nothing
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path0)
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Runs an action; each message box it opens is answered with the given result, and each
     ''' InputBox with the given text.
     ''' </summary>

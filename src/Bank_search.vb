@@ -43,7 +43,9 @@ Public Class bank_search
                 .Columns(2).HeaderText = "شماره حساب"
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "خطای زیر موجود است")
+        Finally
+            con.Close()
         End Try
     End Sub
 

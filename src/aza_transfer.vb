@@ -28,8 +28,8 @@ Public Class aza_transfer
 
     ''' <summary>
     ''' Each of the three inserts opens the shared connection itself and sits in its own Try, so
-    ''' they are not one transaction. A failure in one leaves earlier rows saved and still lets the
-    ''' later inserts run.
+    ''' they are not one transaction. A failure in one leaves earlier rows saved; a failed withdrawal
+    ''' stops the later inserts, while a failed bank entry still lets the deposit run.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
@@ -59,6 +59,7 @@ Public Class aza_transfer
             ' The 711 and 712 prefixes tell the user which insert failed.
             MessageBox.Show("711" & msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
             con.Close()
+            Exit Sub
         End Try
 
         Try
@@ -85,6 +86,8 @@ Public Class aza_transfer
             cmd.ExecuteNonQuery()
             con.Close()
         Catch ex As Exception
+            MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
+            con.Close()
         End Try
 
         Try

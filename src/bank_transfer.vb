@@ -108,7 +108,11 @@ Public Class bank_transfer
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim mablag As Double = txt_mablagh.Text
+        Dim mablag As Double
+        If Not Double.TryParse(txt_mablagh.Text, mablag) Then
+            MessageBox.Show("لطفا اطلاعات  را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            Exit Sub
+        End If
         Dim mande As Double = lbl_mande.Text
 
         ' An amount equal to the balance passes.
@@ -148,6 +152,8 @@ Public Class bank_transfer
             con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            con.Close()
+            Exit Sub
         End Try
 
         ' hesab 2
@@ -155,9 +161,9 @@ Public Class bank_transfer
             Dim ds As New DataSet
             Dim cmd As New OleDb.OleDbCommand
             Dim da As New OleDb.OleDbDataAdapter
-            ' The destination row mirrors the source row, with the amount in variz. Each insert
-            ' has its own Try, so if one fails the other is still written and the success message
-            ' still shows.
+            ' The destination row mirrors the source row, with the amount in variz. If the source
+            ' insert fails the transfer stops before this row; if this one fails the success
+            ' message still shows.
             cmd.CommandText = "insert into Tbl_cardex ( vahed_id, sarfasl, hazine, variz, tarikh, tozihat, sh_fish, tbl_bank_name_id ) values (@vahed_id,@sarfasl,@hazine,@variz,@tarikh,@tozihat,@sh_fish,@tbl_bank_name_id )"
             cmd.Parameters.Clear()
             cmd.Parameters.Add("@vahed_id", OleDbType.WChar).Value = "999999"
@@ -175,6 +181,7 @@ Public Class bank_transfer
             con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            con.Close()
         End Try
 
 

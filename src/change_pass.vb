@@ -11,9 +11,12 @@ Public Class change_pass
     Private Sub UID(ByVal cmd As OleDb.OleDbCommand)
         connect()
         cmd.Connection = con
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
     End Sub
     Private Sub change_pass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = main.Icon
@@ -44,13 +47,17 @@ Public Class change_pass
             cmd.CommandText = "UPDATE tbl_users set pass=@npass"
             cmd.Parameters.Clear()
             cmd.Parameters.Add("@npass", OleDbType.WChar).Value = np.ToString
-            UID(cmd)
+            Try
+                UID(cmd)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             MessageBox.Show("رمز عبور تغییر یافت", msg_str.title_msg_info.ToString)
             Me.Close()
             login.Close()
         Else
             MessageBox.Show("رمز عبور و تکرار رمز عبور یکسان نمی باشد،مجددا تلاش نمایید", "ذخیره اطلاعات")
-            Me.Close()
         End If
     End Sub
 End Class

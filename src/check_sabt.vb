@@ -102,6 +102,7 @@ Public Class check_sabt
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            con.Close()
         End Try
 
 
@@ -156,13 +157,13 @@ Public Class check_sabt
 
             ' Setting this raises TextChanged, which reloads the grid when the value differs from
             ' the current document id.
-            lbl_sanad_id.Text = DataGridView1.Item(1, selected).Value
-            txt_date.Text = DataGridView1.Item(2, selected).Value
-            txt_bank.Text = DataGridView1.Item(3, selected).Value
-            txt_mablagh.Text = DataGridView1.Item(4, selected).Value
-            txt_sader.Text = DataGridView1.Item(5, selected).Value
-            txt_daryaft.Text = DataGridView1.Item(6, selected).Value
-            txt_tozih.Text = DataGridView1.Item(7, selected).Value
+            lbl_sanad_id.Text = Convert.ToString(DataGridView1.Item(1, selected).Value)
+            txt_date.Text = Convert.ToString(DataGridView1.Item(2, selected).Value)
+            txt_bank.Text = Convert.ToString(DataGridView1.Item(3, selected).Value)
+            txt_mablagh.Text = Convert.ToString(DataGridView1.Item(4, selected).Value)
+            txt_sader.Text = Convert.ToString(DataGridView1.Item(5, selected).Value)
+            txt_daryaft.Text = Convert.ToString(DataGridView1.Item(6, selected).Value)
+            txt_tozih.Text = Convert.ToString(DataGridView1.Item(7, selected).Value)
 
             ' Edit and delete act on the selected grid row, so they stay disabled until a row is
             ' clicked. Save is disabled meanwhile.
@@ -176,10 +177,10 @@ Public Class check_sabt
     End Sub
 
     Private Sub btn_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit.Click
+        Dim con As New OleDbConnection
         Try
 
             Dim constring As String = connectiondb.con_str
-            Dim con As New OleDbConnection
             Dim cmd As New OleDbCommand
             con.ConnectionString = constring
             con.Open()
@@ -207,6 +208,7 @@ Public Class check_sabt
             load_data()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            con.Close()
         End Try
     End Sub
 
@@ -236,6 +238,7 @@ Public Class check_sabt
                 MessageBox.Show(msg_str.del_ok, msg_str.title_msg_info)
                 load_data()
             Catch ex As Exception
+                MessageBox.Show(msg_str.error_msg & System.Environment.NewLine & ex.Message, msg_str.title_msg_info)
                 con.Close()
             End Try
         End If

@@ -57,7 +57,7 @@ Public Class daramad_sarfasl
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click
-        If TextBox1.Text = "" Then
+        If Trim(TextBox1.Text) = "" Then
             MessageBox.Show("لطفا اطلاعات  را بصورت کامل وارد نمایید", title_msg_buzz)
         Else
 

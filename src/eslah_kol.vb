@@ -123,7 +123,7 @@ Public Class eslah_kol
             Dim newCmd As New OleDbCommand
             Dim adapter = New OleDbDataAdapter
             ' The entry is updated by id here. The matching expense row below is updated through
-            ' TIM. A failure in this block shows nothing, and the expense update still runs.
+            ' TIM. A failure in this block is shown, and the expense update does not run.
             newCmd.CommandText = "update Tbl_cardex set  tarikh=@tarikh, hazine=@hazine ,variz=@variz ,tozihat=@tozihat where id=@id"
             newCmd.Parameters.Clear()
             newCmd.Parameters.Add("@tarikh", OleDbType.WChar).Value = TextBox2.Text
@@ -139,7 +139,9 @@ Public Class eslah_kol
             newCmd.ExecuteNonQuery()
             con.Close()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             con.Close()
+            Exit Sub
         End Try
         Try
             Dim newConn As New DataSet
@@ -208,6 +210,7 @@ Public Class eslah_kol
             TextBox5.Text = ""
             TextBox6.Text = ""
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             con.Close()
         End Try
     End Sub
@@ -232,13 +235,12 @@ Public Class eslah_kol
                     con.Open()
                     newCmd.ExecuteNonQuery()
                     con.Close()
-                    ' The group delete finds expense records by sarfasl, tarikh and tozihat, not
-                    ' by TIM.
-                    newCmd.CommandText = "delete from tbl_hazine  where sarfasl=@sarfasl and tarikh=@tarikh and tozihat=@tozihat"
+                    ' The group delete finds expense records by sarfasl plus TIM, like the single
+                    ' delete.
+                    newCmd.CommandText = "delete from tbl_hazine  where sarfasl=@sarfasl and TIM=@TIM"
                     newCmd.Parameters.Clear()
                     newCmd.Parameters.Add("@sarfasl", OleDbType.WChar).Value = DataGridView1.Item("sarfasl", i).Value
-                    newCmd.Parameters.Add("@tarikh", OleDbType.WChar).Value = DataGridView1.Item("tarikh", i).Value
-                    newCmd.Parameters.Add("@tozihat", OleDbType.WChar).Value = DataGridView1.Item("tozihat", i).Value
+                    newCmd.Parameters.Add("@TIM", OleDbType.WChar).Value = DataGridView1.Item("TIM", i).Value
                     connect()
                     newCmd.Connection = con
                     con.Open()
@@ -246,7 +248,6 @@ Public Class eslah_kol
                     con.Close()
 
 
-                    TextBox1.Text = ""
                     TextBox2.Text = ""
                     TextBox3.Text = ""
                     TextBox4.Text = ""
@@ -258,6 +259,7 @@ Public Class eslah_kol
                 End Try
             End If
         Next
+        TextBox1.Text = ""
         ' This message is shown after the loop even if some rows failed.
         MessageBox.Show(msg_str.del_ok, msg_str.title_msg_info)
         load_data()

@@ -106,18 +106,18 @@ Public Class heyat_modire
     'نمایش اطلاعات با کلیک روی دیتاگرید ویو
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
+            Dim row As Integer
+            row = DataGridView1.CurrentRow.Index
+            txt_name.Text = Convert.ToString(DataGridView1.Item(1, row).Value)
+            Combo_tahsilat.Text = Convert.ToString(DataGridView1.Item(2, row).Value)
+            txt_sen.Text = Convert.ToString(DataGridView1.Item(3, row).Value)
+            txt_phone.Text = Convert.ToString(DataGridView1.Item(4, row).Value)
+            txt_tozih.Text = Convert.ToString(DataGridView1.Item(5, row).Value)
             btn_del.Enabled = True
             ' Save is disabled so a selected record is changed through edit rather than inserted a
             ' second time.
             btn_save.Enabled = False
             Button1.Enabled = True
-            Dim row As Integer
-            row = DataGridView1.CurrentRow.Index
-            txt_name.Text = DataGridView1.Item(1, row).Value
-            Combo_tahsilat.Text = DataGridView1.Item(2, row).Value
-            txt_sen.Text = DataGridView1.Item(3, row).Value
-            txt_phone.Text = DataGridView1.Item(4, row).Value
-            txt_tozih.Text = DataGridView1.Item(5, row).Value
         Catch ex As Exception
         End Try
     End Sub
@@ -159,6 +159,7 @@ Public Class heyat_modire
             End If
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_buzz)
+            con.Close()
         End Try
     End Sub
 
@@ -198,6 +199,7 @@ Public Class heyat_modire
             Button1.Enabled = False
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_buzz)
+            con.Close()
         End Try
     End Sub
 End Class

@@ -153,10 +153,11 @@ Public Class login
     End Sub
 
     Private Sub update_soft()
+        Dim connection As New OleDbConnection
         Try
             'update database
             Dim connection_string As String = connectiondb.con_str
-            Dim connection As New OleDbConnection
+            connection.Close()
             Dim cmd As New OleDbCommand
             connection.ConnectionString = connection_string
             connection.Open()
@@ -178,7 +179,7 @@ Public Class login
         Try
             'update database
             Dim connection_string As String = connectiondb.con_str
-            Dim connection As New OleDbConnection
+            connection.Close()
             Dim cmd As New OleDbCommand
             connection.ConnectionString = connection_string
             connection.Open()
@@ -205,7 +206,7 @@ Public Class login
         Try
             'update database
             Dim connection_string As String = connectiondb.con_str
-            Dim connection As New OleDbConnection
+            connection.Close()
             Dim cmd As New OleDbCommand
             connection.ConnectionString = connection_string
             connection.Open()
@@ -222,7 +223,7 @@ Public Class login
         Try
             'update database
             Dim connection_string As String = connectiondb.con_str
-            Dim connection As New OleDbConnection
+            connection.Close()
             Dim cmd As New OleDbCommand
             connection.ConnectionString = connection_string
             connection.Open()
@@ -238,7 +239,7 @@ Public Class login
         Try
             'update database
             Dim connection_string As String = connectiondb.con_str
-            Dim connection As New OleDbConnection
+            connection.Close()
             Dim cmd As New OleDbCommand
             connection.ConnectionString = connection_string
             connection.Open()
@@ -256,7 +257,7 @@ Public Class login
 
             'update database
             Dim connection_string As String = connectiondb.con_str
-            Dim connection As New OleDbConnection
+            connection.Close()
             Dim cmd As New OleDbCommand
             connection.ConnectionString = connection_string
             connection.Open()
@@ -273,7 +274,7 @@ Public Class login
         Try
             'update database
             Dim connection_string As String = connectiondb.con_str
-            Dim connection As New OleDbConnection
+            connection.Close()
             Dim cmd As New OleDbCommand
             connection.ConnectionString = connection_string
             connection.Open()
@@ -293,6 +294,7 @@ Public Class login
             MessageBox.Show("بانک اطلاعاتی بروز شد", "توجه نمایید")
         Catch ex As Exception
         End Try
+        connection.Close()
     End Sub
 
     Private Sub login_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -124,9 +124,15 @@ Public Class pardakht
                 Cmd.Parameters.Add("@id", OleDbType.WChar).Value = DataGridView1.Item(0, index).Value.ToString
                 connect()
                 Cmd.Connection = con
-                con.Open()
-                Cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    con.Open()
+                    Cmd.ExecuteNonQuery()
+                    con.Close()
+                Catch ex As Exception
+                    MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
+                    con.Close()
+                    Exit Sub
+                End Try
                 MessageBox.Show(msg_str.del_ok, msg_str.title_msg_info)
                 load_data()
 
@@ -198,11 +204,17 @@ Public Class pardakht
             Cmd.Connection = con
             con.Open()
             Cmd.ExecuteNonQuery()
+            Cmd.CommandText = "SELECT @@IDENTITY"
+            Cmd.Parameters.Clear()
+            Dim new_id As String = Convert.ToString(Cmd.ExecuteScalar())
             con.Close()
             MessageBox.Show(msg_str.save_msg, msg_str.title_msg_info)
-            ' The grid is reloaded before printing, so the receipt uses the row that is current
-            ' after the reload.
+            ' The grid is reloaded before printing, and the saved row is made current so the
+            ' receipt uses it.
             load_data()
+            For i As Integer = 0 To DataGridView1.RowCount - 1
+                If Convert.ToString(DataGridView1.Item(0, i).Value) = new_id Then DataGridView1.CurrentCell = DataGridView1.Item(0, i)
+            Next
             txt_date.Focus()
 
             Dim index As Integer = DataGridView1.CurrentRow.Index
@@ -233,8 +245,8 @@ Public Class pardakht
             Label7.Visible = False
             Button3.Visible = True
             Label8.Text = "سند شماره: " & DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
-            TextBox1.Text = DataGridView1.Item(6, DataGridView1.CurrentRow.Index).Value  ''  توضیحات
-            TextBox2.Text = DataGridView1.Item(7, DataGridView1.CurrentRow.Index).Value   ''  ش فیش
+            TextBox1.Text = Convert.ToString(DataGridView1.Item(6, DataGridView1.CurrentRow.Index).Value)  ''  توضیحات
+            TextBox2.Text = Convert.ToString(DataGridView1.Item(7, DataGridView1.CurrentRow.Index).Value)   ''  ش فیش
         Catch ex As Exception
 
         End Try

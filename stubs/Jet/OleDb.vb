@@ -137,6 +137,12 @@ Namespace Global.System.Data.OleDb
             End Using
         End Function
 
+        Public Function ExecuteScalar() As Object
+            Using c As SqliteCommand = Prepare("ExecuteScalar")
+                Return c.ExecuteScalar()
+            End Using
+        End Function
+
         ' The SQLite command for CommandText: translated, with the values bound by position.
         Friend Function Prepare(caller As String) As SqliteCommand
             If Connection Is Nothing OrElse Connection.Sqlite Is Nothing Then
@@ -243,7 +249,8 @@ Namespace Global.System.Data.OleDb
         ' first appearance, the i-th written as @p(i+1).
         Function Translate(jet As String, names As List(Of String)) As String
             Dim parts As New List(Of String)
-            For Each m As Match In Tokens.Matches(If(jet, ""))
+            jet = Regex.Replace(If(jet, ""), "@@identity\b", "last_insert_rowid()", RegexOptions.IgnoreCase)   ' the last id this connection added
+            For Each m As Match In Tokens.Matches(jet)
                 Dim t As String = m.Value
                 If t.StartsWith("@") Then
                     Dim key As String = t.ToLowerInvariant()

@@ -33,7 +33,7 @@ Public Class pardakht_grp
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg & System.Environment.NewLine & ex.Message, msg_str.title_msg_info)
             con.Close()
-
+            Exit Sub
         End Try
 
         With DataGridView1
@@ -180,6 +180,8 @@ Public Class pardakht_grp
         Next
         ' Rebinding to a fresh DataSet clears all check marks.
         load_data()
+        Label7.Text = 0
+        Label9.Text = 0
         txt_date.Focus()
         MessageBox.Show(msg_str.save_msg)
         MessageBox.Show("عملیات به پایان رسید")

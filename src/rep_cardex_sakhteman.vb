@@ -9,7 +9,7 @@ Public Class rep_cardex_sakhteman
         ' Keeps the first 8 characters (year/month/) and appends a day. For example, 2020/05/17
         ' becomes 2020/05/01.
         txt_date.Text = Mid(main.lbl_date.Text, 1, 8) + "01"
-        MaskedTextBox1.Text = Mid(main.lbl_date.Text, 1, 8) + "30"
+        MaskedTextBox1.Text = Mid(main.lbl_date.Text, 1, 8) + "31"
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -46,12 +46,12 @@ Public Class rep_movaghat
         ' selects the creditor query.
         If Label2.Text = 0 Then
             If CheckBox1.Checked Then
+                Dim connection As OleDbConnection = New OleDbConnection()
                 Try
                     Dim data As DataSet = New DataSet
                     Dim cmd As OleDbCommand = New OleDbCommand
                     Dim ad As New OleDbDataAdapter
                     Dim strconnection As String = con_str
-                    Dim connection As OleDbConnection = New OleDbConnection()
                     connection.ConnectionString = strconnection
                     connection.Open()
                     cmd.Connection = connection
@@ -74,10 +74,10 @@ Public Class rep_movaghat
                     connect()
                     data.Clear()
                     ' An empty ComboBox1 text turns the pattern into '%%', which matches every
-                    ' block. The text is read even when CheckBox2 is unchecked.
+                    ' block. The text is read only when CheckBox2 is checked.
                     cmd.CommandText = "SELECT * From qu_bedehkaran where block like '%' + @block +'%' order by block,tabaghe,vahed_no,jam"
                     cmd.Parameters.Clear()
-                    cmd.Parameters.Add("@block", OleDbType.WChar).Value = ComboBox1.Text.ToString
+                    cmd.Parameters.Add("@block", OleDbType.WChar).Value = If(CheckBox2.Checked, ComboBox1.Text.ToString, "")
                     cmd.Connection = con
                     ad.SelectCommand = cmd
                     ad.SelectCommand.Connection = con
@@ -97,6 +97,7 @@ Public Class rep_movaghat
                     Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.PageWidth
                 Catch ex As Exception
                     MessageBox.Show(error_msg & Environment.NewLine & ex.Message, title_msg_info)
+                    connection.Close()
                     con.Close()
                 End Try
 
@@ -107,10 +108,10 @@ Public Class rep_movaghat
                     Dim ad As New OleDbDataAdapter
                     connect()
                     data.Clear()
-                    ' With no date range, this reads the stored query as last created, so its rows
-                    ' keep the dates from the last dated run. The block filter is not applied
-                    ' here.
-                    cmd.CommandText = "SELECT * From qu_bedehkaran order by block,tabaghe,vahed_no,jam"
+                    ' With no date range, this reads the same grouping as the stored query over
+                    ' every date, so its rows cover the whole period. The block filter is not
+                    ' applied here.
+                    cmd.CommandText = "SELECT * From (SELECT tbl_vahed_ha.nam, tbl_vahed_ha.tabaghe, tbl_vahed_ha.vahed_no, Tbl_cardex.vahed_id, Sum(Tbl_cardex.hazine) AS SumOfhazine, Sum(Tbl_cardex.variz) AS SumOfvariz, Sum([variz]-[hazine]) AS jam, tbl_vahed_ha.block FROM Tbl_cardex INNER JOIN tbl_vahed_ha ON Tbl_cardex.vahed_id = tbl_vahed_ha.id GROUP BY tbl_vahed_ha.nam, tbl_vahed_ha.tabaghe, tbl_vahed_ha.vahed_no, Tbl_cardex.vahed_id, tbl_vahed_ha.block HAVING (((Sum([variz]-[hazine]))<0))) AS q order by block,tabaghe,vahed_no,jam"
                     cmd.Parameters.Clear()
                     cmd.Connection = con
                     ad.SelectCommand = cmd
@@ -133,12 +134,12 @@ Public Class rep_movaghat
             End If
         Else
             If CheckBox1.Checked Then
+                Dim connection As OleDbConnection = New OleDbConnection()
                 Try
                     Dim data As DataSet = New DataSet
                     Dim cmd As OleDbCommand = New OleDbCommand
                     Dim ad As New OleDbDataAdapter
                     Dim strconnection As String = con_str
-                    Dim connection As OleDbConnection = New OleDbConnection()
                     connection.ConnectionString = strconnection
                     connection.Open()
                     cmd.Connection = connection
@@ -157,7 +158,7 @@ Public Class rep_movaghat
                     data.Clear()
                     cmd.CommandText = "SELECT * From qu_bestankaran where block like '%' + @block +'%' order by block,tabaghe,vahed_no,jam"
                     cmd.Parameters.Clear()
-                    cmd.Parameters.Add("@block", OleDbType.WChar).Value = ComboBox1.Text.ToString
+                    cmd.Parameters.Add("@block", OleDbType.WChar).Value = If(CheckBox2.Checked, ComboBox1.Text.ToString, "")
                     cmd.Connection = con
                     ad.SelectCommand = cmd
                     ad.SelectCommand.Connection = con
@@ -176,6 +177,7 @@ Public Class rep_movaghat
                     Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.PageWidth
                 Catch ex As Exception
                     MessageBox.Show(error_msg & Environment.NewLine & ex.Message, title_msg_info)
+                    connection.Close()
                     con.Close()
                 End Try
 
@@ -186,7 +188,7 @@ Public Class rep_movaghat
                     Dim ad As New OleDbDataAdapter
                     connect()
                     data.Clear()
-                    cmd.CommandText = "SELECT * From qu_bestankaran order by block,tabaghe,vahed_no,jam"
+                    cmd.CommandText = "SELECT * From (SELECT tbl_vahed_ha.nam, tbl_vahed_ha.tabaghe, tbl_vahed_ha.vahed_no, Tbl_cardex.vahed_id, Sum(Tbl_cardex.hazine) AS SumOfhazine, Sum(Tbl_cardex.variz) AS SumOfvariz, Sum([variz]-[hazine]) AS jam, tbl_vahed_ha.block FROM Tbl_cardex INNER JOIN tbl_vahed_ha ON Tbl_cardex.vahed_id = tbl_vahed_ha.id GROUP BY tbl_vahed_ha.nam, tbl_vahed_ha.tabaghe, tbl_vahed_ha.vahed_no, Tbl_cardex.vahed_id, tbl_vahed_ha.block HAVING (((Sum([variz]-[hazine]))>0))) AS q order by block,tabaghe,vahed_no,jam"
                     cmd.Parameters.Clear()
                     cmd.Connection = con
                     ad.SelectCommand = cmd
@@ -212,8 +214,7 @@ Public Class rep_movaghat
     End Sub
 
     ''' <summary>
-    ''' Unchecking disables the combo but keeps its text, which the dated queries still use as the
-    ''' block filter.
+    ''' Unchecking disables the combo; its text stays but is no longer used as the block filter.
     ''' </summary>
     Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.Checked Then

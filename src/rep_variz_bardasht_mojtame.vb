@@ -125,7 +125,7 @@ Public Class rep_variz_bardasht_mojtame
                 connect()
 
                 ds.Clear()
-                cmd.CommandText = "SELECT Tbl_cardex.id, (tbl_vahed_ha.nam & tbl_vahed_ha.vahed_no) as nam , Tbl_cardex.vahed_id, Tbl_cardex.sarfasl, Tbl_cardex.hazine, Tbl_cardex.variz, Tbl_cardex.tarikh, Tbl_cardex.tozihat, Tbl_cardex.sh_fish FROM Tbl_cardex LEFT JOIN tbl_vahed_ha ON Tbl_cardex.vahed_id = tbl_vahed_ha.id  WHERE (((Tbl_cardex.hazine)>0) and ((Tbl_cardex.vahed_id)>0) AND  ((Tbl_cardex.tarikh) >= @date1) and ((Tbl_cardex.tarikh) <= @date2) AND ((Tbl_cardex.hazine)=0)) OR (((Tbl_cardex.vahed_id)=999999) AND ((Tbl_cardex.tarikh) >= @date1) and ((Tbl_cardex.tarikh) <= @date2) AND ((Tbl_cardex.hazine)>=0) AND ((Tbl_cardex.variz)>=0)) order by tarikh"
+                cmd.CommandText = "SELECT Tbl_cardex.id, (tbl_vahed_ha.nam & tbl_vahed_ha.vahed_no) as nam , Tbl_cardex.vahed_id, Tbl_cardex.sarfasl, Tbl_cardex.hazine, Tbl_cardex.variz, Tbl_cardex.tarikh, Tbl_cardex.tozihat, Tbl_cardex.sh_fish FROM Tbl_cardex LEFT JOIN tbl_vahed_ha ON Tbl_cardex.vahed_id = tbl_vahed_ha.id  WHERE (((Tbl_cardex.variz)>0) and ((Tbl_cardex.vahed_id)>0) AND  ((Tbl_cardex.tarikh) >= @date1) and ((Tbl_cardex.tarikh) <= @date2) AND ((Tbl_cardex.hazine)=0)) OR (((Tbl_cardex.vahed_id)=999999) AND ((Tbl_cardex.tarikh) >= @date1) and ((Tbl_cardex.tarikh) <= @date2) AND ((Tbl_cardex.hazine)>=0) AND ((Tbl_cardex.variz)>=0)) order by tarikh"
                 cmd.Parameters.Clear()
                 cmd.Parameters.Add("@date1", OleDbType.WChar).Value = txt_date.Text.ToString
                 cmd.Parameters.Add("@date2", OleDbType.WChar).Value = MaskedTextBox1.Text.ToString

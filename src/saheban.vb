@@ -1,6 +1,7 @@
 Imports System.Data.oledb
 Public Class saheban
     Dim con As New OleDb.OleDbConnection
+    Dim edit_id As Object
 
     Private Sub connect()
 
@@ -245,6 +246,7 @@ Public Class saheban
             End If
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_buzz)
+            con.Close()
         End Try
     End Sub
 
@@ -272,7 +274,7 @@ Public Class saheban
             cmd.Parameters.Add("@op1", OleDbType.WChar).Value = NumericUpDown5.Value.ToString
             cmd.Parameters.Add("@op2", OleDbType.WChar).Value = NumericUpDown6.Value.ToString
             ' @id is added last because it is the last placeholder, in the WHERE clause.
-            cmd.Parameters.Add("@id", OleDbType.WChar).Value = DataGridView1.Item(0, row_inx).Value
+            cmd.Parameters.Add("@id", OleDbType.WChar).Value = edit_id
 
             connect()
 
@@ -307,8 +309,9 @@ Public Class saheban
 
             ' The buttons are switched before the fields are filled. A value that fails to
             ' convert, or is outside a NumericUpDown's Minimum/Maximum, stops the copy at that
-            ' field, and the empty Catch hides it.
+            ' field, and the Catch returns the form to add mode.
             Dim row_inx As Integer = DataGridView1.CurrentRow.Index
+            edit_id = DataGridView1.Item(0, row_inx).Value
 
             btn_edit.Enabled = True
             btn_del.Enabled = True
@@ -342,7 +345,9 @@ Public Class saheban
 
 
         Catch ex As Exception
-
+            btn_edit.Enabled = False
+            btn_del.Enabled = False
+            btn_save.Enabled = True
         End Try
     End Sub
 

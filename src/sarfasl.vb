@@ -17,6 +17,7 @@ Imports System.Windows.Forms.ToolTip
 Imports System.Data.OleDb
 Public Class sarfasl
     Dim con As New OleDbConnection
+    Private edit_id As Object
     Private Sub connect()
         ' The connection is shared by every action, so the string is set again before each Open.
         con.ConnectionString = connectiondb.con_str
@@ -133,6 +134,7 @@ Public Class sarfasl
             End If
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_buzz)
+            con.Close()
         End Try
     End Sub
     ''' <summary>
@@ -152,6 +154,7 @@ Public Class sarfasl
             ' is empty.
             Me.NumericUpDown2.Value = DataGridView1.Item(4, a).Value
             Me.TextBox4.Text = DataGridView1.Item(5, a).Value
+            edit_id = DataGridView1.Item(0, a).Value
             btn_edit.Enabled = True
             btn_del.Enabled = True
             btn_save.Enabled = False
@@ -174,9 +177,8 @@ Public Class sarfasl
             cmd.Parameters.Add("@vahed", OleDbType.WChar).Value = Me.ComboBox2.Text.ToString()
             cmd.Parameters.Add("@khali", OleDbType.WChar).Value = Me.NumericUpDown2.Value.ToString()
             cmd.Parameters.Add("@tozih", OleDbType.WChar).Value = Me.TextBox4.Text.ToString()
-            ' The id comes from the hidden column 0 of whichever row is current at click time, not
-            ' necessarily the row loaded by the double-click.
-            cmd.Parameters.Add("@id", OleDbType.WChar).Value = DataGridView1.Item(0, a).Value
+            ' The id comes from the hidden column 0 of the row loaded by the double-click.
+            cmd.Parameters.Add("@id", OleDbType.WChar).Value = edit_id
             connect()
             cmd.Connection = con
             con.Open()

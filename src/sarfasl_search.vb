@@ -61,7 +61,8 @@ Public Class sarfasl_search
     ''' closes the dialog.
     ''' </summary>
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        Dim i As Integer = DataGridView1.CurrentRow.Index
+        If e.RowIndex < 0 Then Exit Sub
+        Dim i As Integer = e.RowIndex
         If hazine_ha.Visible = True Then
             hazine_ha.Label1.Text = DataGridView1.Item(0, i).Value
             hazine_ha.lbl_sarfasl.Text = DataGridView1.Item(1, i).Value

@@ -53,7 +53,7 @@ Public Class send_sms
                 ' Rows whose ownership type equals this value are treated as owners. Every other
                 ' value, including empty, counts as a tenant here and in the select-tenants
                 ' button.
-                If DataGridView1.Item(6, a).Value = "مالک" Then
+                If Convert.ToString(DataGridView1.Item(6, a).Value) = "مالک" Then
                     DataGridView1.Rows(a).DefaultCellStyle.ForeColor = Color.Maroon
                 End If
             Next
@@ -159,6 +159,12 @@ Public Class send_sms
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub DataGridView1_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.CurrentCellDirtyStateChanged
+        If TypeOf DataGridView1.CurrentCell Is DataGridViewCheckBoxCell AndAlso DataGridView1.IsCurrentCellDirty Then
+            DataGridView1.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End If
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
@@ -284,7 +290,7 @@ Public Class send_sms
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         For a As Integer = 0 To DataGridView1.RowCount - 1
-            If DataGridView1.Item(6, a).Value = "مالک" Then
+            If Convert.ToString(DataGridView1.Item(6, a).Value) = "مالک" Then
                 DataGridView1.Item(0, a).Value = True
             Else
                 DataGridView1.Item(0, a).Value = False
@@ -294,7 +300,7 @@ Public Class send_sms
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         For a As Integer = 0 To DataGridView1.RowCount - 1
-            If DataGridView1.Item(6, a).Value = "مالک" Then
+            If Convert.ToString(DataGridView1.Item(6, a).Value) = "مالک" Then
                 DataGridView1.Item(0, a).Value = False
             Else
                 DataGridView1.Item(0, a).Value = True

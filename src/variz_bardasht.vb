@@ -144,6 +144,7 @@ Public Class variz_bardasht
                 If mande_bank.lbl_mande_bank.Text < daramad Then
                     MessageBox.Show("مبلغ درخواستی شما از حساب " & lbl_bank_name.Text & " بیشتر می باشد " & Environment.NewLine & "لطفا از سایر حساب های مجتمع مبلغ مورد نظر را برداشت نمایید ویا مبلغی به این حساب منقل نمایید")
                     mande_bank.Show()
+                    Exit Sub
                 Else
 
 
@@ -215,9 +216,9 @@ Public Class variz_bardasht
                     mande_bank.lbl_bank_name.Text = lbl_bank_name.Text
                     mande_bank.load_mande_bank()
 
-                    ' This check runs again, with the balance reloaded after any complex
+                    ' This check runs again against the balance as it stood before the complex
                     ' withdrawal above was saved.
-                    If mande_bank.lbl_mande_bank.Text < daramad Then
+                    If mande_bank.lbl_mande_bank.Text + daramad < daramad Then
                         MessageBox.Show("مبلغ درخواستی شما از حساب " & lbl_bank_name.Text & " بیشتر می باشد " & Environment.NewLine & "لطفا از سایر حساب های مجتمع مبلغ مورد نظر را برداشت نمایید ویا مبلغی به این حساب منقل نمایید")
                         mande_bank.Show()
                     Else
@@ -282,8 +283,7 @@ Public Class variz_bardasht
             ' The row deleted is the current row. Column 0 holds Tbl_cardex.id.
             Dim id_radif As Integer = DataGridView1.CurrentRow.Index
             Dim result As Integer = MsgBox(del_msg, MsgBoxStyle.OkCancel, title_msg_buzz)
-            ' 1 is the OK result of an OkCancel box. Any failure in the delete is silently
-            ' ignored.
+            ' 1 is the OK result of an OkCancel box. Any failure in the delete is reported.
             If result = 1 Then
 
                 Dim cmd As New OleDbCommand
@@ -305,7 +305,8 @@ Public Class variz_bardasht
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(error_msg & Environment.NewLine & ex.Message, title_msg_info)
+            con.Close()
         End Try
     End Sub
 

@@ -94,6 +94,7 @@ Public Class daramad_sarfasl
 
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         ' Any failure here, such as a click with no current row, is ignored.
+        If e.RowIndex < 0 Then Exit Sub
         Try
             Dim irow As Integer = DataGridView1.CurrentRow.Index
             lbl_id.Text = DataGridView1.Item(0, irow).Value

@@ -142,6 +142,7 @@ Public Class jalasat
             End If
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_buzz)
+            con.Close()
         End Try
 
 

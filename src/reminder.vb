@@ -91,6 +91,7 @@ Public Class reminder
             load_data()
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_info)
+            con.Close()
         End Try
 
 
@@ -138,6 +139,7 @@ Public Class reminder
 
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_buzz)
+            con.Close()
         End Try
 
         ' The fields are cleared and the grid reloaded even when delete is cancelled or fails.

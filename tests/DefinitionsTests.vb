@@ -101,6 +101,18 @@ Public Class DefinitionsTests
         ClickCell(form.DataGridView1, 1, 0, True)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Equal(0, Rows("SELECT * FROM tbl_vahed_ha").Rows.Count)
+
+        ' A single click on another row after the double-click leaves the loaded unit the one edited.
+        Answer(Sub() form.btn_save.PerformClick())
+        form.TextBox1.Text = "دوم"
+        form.TextBox4.Text = "A"
+        form.NumericUpDown2.Value = 8
+        Answer(Sub() form.btn_save.PerformClick())
+        ClickCell(form.DataGridView1, 1, 0, True)
+        ClickCell(form.DataGridView1, 1, 1)
+        form.TextBox1.Text = "نادری"
+        Answer(Sub() form.btn_edit.PerformClick())
+        Assert.Equal({"نادری", "دوم"}, Rows("SELECT nam FROM tbl_vahed_ha ORDER BY id").Rows.Cast(Of DataRow).Select(Function(x) x(0)))
     End Sub
 
     <Fact>
@@ -138,6 +150,16 @@ Public Class DefinitionsTests
         ClickCell(form.DataGridView1, 1, 0, True)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Equal(0, Rows("SELECT * FROM tbl_sarfasl").Rows.Count)
+
+        ' A single click on another row after the double-click leaves the loaded heading the one edited.
+        Answer(Sub() form.btn_save.PerformClick())
+        form.TextBox1.Text = "باغبانی"
+        Answer(Sub() form.btn_save.PerformClick())
+        ClickCell(form.DataGridView1, 1, 0, True)
+        ClickCell(form.DataGridView1, 1, 1)
+        form.TextBox1.Text = "نگهبانی"
+        Answer(Sub() form.btn_edit.PerformClick())
+        Assert.Equal({"نگهبانی", "باغبانی"}, Rows("SELECT sarfasl FROM tbl_sarfasl ORDER BY id").Rows.Cast(Of DataRow).Select(Function(x) x(0)))
     End Sub
 
     <Fact>

@@ -61,6 +61,14 @@ Public Class Money2Tests
         Answer(Sub() ClickRow(f.DataGridView1, 0, True))
         Assert.Equal(2, Rows("SELECT * FROM Tbl_cardex").Rows.Count)
         Assert.Equal("1,500,000", f.lbl_s_hazine.Text)
+
+        ' Posted to a unit, a withdrawal within the balance (500,000) is saved on both sides.
+        f.CheckBox1.Checked = True
+        f.Button2.PerformClick()
+        ClickRow(MyProject.Forms.vahed_search.DataGridView1, 0)
+        f.txt_mablagh.Text = "300000"
+        Answer(Sub() f.btn_sabt.PerformClick())
+        Assert.Equal(4, Rows("SELECT * FROM Tbl_cardex").Rows.Count)
     End Sub
 
     <Fact>
@@ -96,6 +104,10 @@ Public Class Money2Tests
         f.txt_mablagh.Text = "1000001"
         Answer(Sub() f.Button3.PerformClick())
         Assert.Equal({"مبلغ درخواستی از موجودی حساب بیشتر می باشد | " & mojtame.msg_str.title_msg_buzz}, Messages)
+        Assert.Equal(1, Rows("SELECT * FROM Tbl_cardex").Rows.Count)
+        f.txt_mablagh.Text = ""
+        Answer(Sub() f.Button3.PerformClick())
+        Assert.Contains("لطفا اطلاعات  را بصورت کامل وارد نمایید | " & mojtame.msg_str.title_msg_buzz, Messages)
         Assert.Equal(1, Rows("SELECT * FROM Tbl_cardex").Rows.Count)
 
         f.txt_mablagh.Text = "400000"
@@ -204,12 +216,15 @@ Public Class Money2Tests
         Assert.Equal({2L, 3L}, Rows("SELECT id FROM Tbl_cardex ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         Assert.Equal({"T2"}, Rows("SELECT TIM FROM tbl_hazine").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
 
-        ' Group delete: every checked row, and its expense by heading, date and note.
+        ' Group delete: every checked row, and its expense by heading and TIM; another expense
+        ' of the same heading, date and note stays.
+        Rows("INSERT INTO tbl_hazine (sarfasl, tarikh, mablagh, tozihat, sh_fish, TIM) VALUES ('برق', '1400/01/05', 400, 'قبض', '-', 'T9')")
         For Each r As DataGridViewRow In f.DataGridView1.Rows
             r.Cells("chk").Value = True
         Next
         Answer(Sub() f.Button3.PerformClick(), DialogResult.Yes)
-        Assert.Equal(0, Rows("SELECT * FROM Tbl_cardex").Rows.Count + Rows("SELECT * FROM tbl_hazine").Rows.Count)
+        Assert.Equal(0, Rows("SELECT * FROM Tbl_cardex").Rows.Count)
+        Assert.Equal({"T9"}, Rows("SELECT TIM FROM tbl_hazine").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         Assert.Equal(0, Count(f.DataGridView1))
         Assert.Empty(Messages.Where(Function(x) x.Contains(mojtame.msg_str.error_msg)))
     End Sub

@@ -35,6 +35,11 @@ Public Class MoneyTests
         Answer(Sub() ClickCell(p.DataGridView1, 2, 0, True))
         Assert.Equal(0, Rows("SELECT id FROM Tbl_cardex").Rows.Count)
         Assert.Equal(0, p.DataGridView1.RowCount)
+
+        ' With a later entry listed first, the receipt is still the saved payment's.
+        Rows("INSERT INTO Tbl_cardex (vahed_id, sarfasl, hazine, variz, tarikh) VALUES (2, 'شارژ', 50, 0, '1499/01/01')")
+        Answer(Sub() p.btn_sabt.PerformClick())
+        Assert.Equal("3", MyProject.Forms.rep_resid_pardakht.TextBox1.Text)
     End Sub
 
     <Fact>

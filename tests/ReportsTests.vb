@@ -76,6 +76,13 @@ Public Class ReportsTests
         Range(r.MaskedTextBox1, r.MaskedTextBox2, r.Button1)
         Assert.Equal("رضا", Col(r.ReportViewer1, "nam"))
         Assert.Equal("1402/01/31", Col(r.ReportViewer1, "max_date", "DataSet2"))
+        r.CheckBox2.Checked = False
+        Range(r.MaskedTextBox1, r.MaskedTextBox2, r.Button1)
+        Assert.Equal("علی,رضا", Col(r.ReportViewer1, "nam"))
+        ' Without dates, every date counts again.
+        r.CheckBox1.Checked = False
+        Click(r.Button1)
+        Assert.Equal("علی -100", Col(r.ReportViewer1, "nam") & " " & Col(r.ReportViewer1, "jam"))
         Assert.Empty(Messages)
     End Sub
 

@@ -252,7 +252,6 @@ Public Class saheban
 
     Private Sub btn_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit.Click
         Try
-            Dim row_inx As Integer = DataGridView1.CurrentRow.Index
             Dim ds As New DataSet
             Dim cmd As New OleDb.OleDbCommand
             Dim dp As New OleDb.OleDbDataAdapter

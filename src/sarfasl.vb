@@ -165,8 +165,6 @@ Public Class sarfasl
 
     Private Sub btn_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_edit.Click
         Try
-            Dim a As Integer
-            a = DataGridView1.CurrentRow.Index
             Dim ds As New DataSet
             Dim cmd As New OleDbCommand
             Dim da As New OleDbDataAdapter

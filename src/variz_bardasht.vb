@@ -216,9 +216,9 @@ Public Class variz_bardasht
                     mande_bank.lbl_bank_name.Text = lbl_bank_name.Text
                     mande_bank.load_mande_bank()
 
-                    ' This check runs again against the balance as it stood before the complex
-                    ' withdrawal above was saved.
-                    If mande_bank.lbl_mande_bank.Text + daramad < daramad Then
+                    ' This check runs again. The complex withdrawal above is already in this
+                    ' balance, so only a balance below zero refuses the unit entry.
+                    If mande_bank.lbl_mande_bank.Text < 0 Then
                         MessageBox.Show("مبلغ درخواستی شما از حساب " & lbl_bank_name.Text & " بیشتر می باشد " & Environment.NewLine & "لطفا از سایر حساب های مجتمع مبلغ مورد نظر را برداشت نمایید ویا مبلغی به این حساب منقل نمایید")
                         mande_bank.Show()
                     Else

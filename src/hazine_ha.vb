@@ -287,8 +287,8 @@ Public Class hazine_ha
         'تقسیم به تعداد نفرات
         If Label3.Text = "تقسیم به تعداد نفرات" Then
             ' Both the ASCII and the Arabic comma are stripped, because the amount box is
-            ' regrouped on every change. Converting to Integer caps the amount at 2,147,483,647.
-            Dim sarfasl1 As Integer = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "")
+            ' regrouped on every change.
+            Dim sarfasl1 As Double = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "")
             Dim sh_noe_b As Integer = lbl_sum_p.Text
             ' Each checked unit pays its tedad times the amount per person. For example, 900,000
             ' over 6 people is 150,000 each, so a unit with tedad 2 gets 300,000.
@@ -303,7 +303,7 @@ Public Class hazine_ha
         End If
         'تقسیم دلخواه1
         If Label3.Text = "تقسیم دلخواه1" Then
-            Dim sarfasl1 As Integer = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "")
+            Dim sarfasl1 As Double = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "")
             Dim sh_noe_d As Integer = s_sum
             sarfasl_Each_unit = sarfasl1 / sh_noe_d
             For I = 0 To DataGridView1.RowCount - 1
@@ -316,7 +316,7 @@ Public Class hazine_ha
         End If
         'تقسیم دلخواه2
         If Label3.Text = "تقسیم دلخواه2" Then
-            Dim sarfasl1 As Integer = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "")
+            Dim sarfasl1 As Double = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "")
             Dim sh_noe_j As Integer = k_sum
             sarfasl_Each_unit = sarfasl1 / sh_noe_j
             For I = 0 To DataGridView1.RowCount - 1
@@ -375,7 +375,7 @@ Public Class hazine_ha
             ' This uses the same weighting as the masahat split, without masahat. With 1,000,000,
             ' 3 "پر" units, 2 others and 50%, each "پر" unit gets 250,000 and each other unit
             ' 125,000. That adds back to 1,000,000.
-            Dim sarfasl_price_1 As Integer, h_kol As Integer, p_each, k_each As Double
+            Dim sarfasl_price_1 As Double, h_kol As Integer, p_each, k_each As Double
             sarfasl_price_1 = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "")
             h_kol = DataGridView1.RowCount
             Dim p_mahsotat, k_mahsotat, sahm_masahat, sahm_p, sahm_k, sahm_darsad As Double
@@ -551,7 +551,7 @@ Public Class hazine_ha
 
         End If
 
-        ' One calculation per entry; the button stays disabled after this.
+        ' One calculation per entry, besides select-all's; the button stays disabled after this.
         btn_mohasebe.Enabled = False
 
 
@@ -581,14 +581,16 @@ Public Class hazine_ha
 
 
         year = Now.Year
-        hour = Now.Hour
-        min = Now.Minute
-        sec = Now.Second
-        ' The digits of year, hour, minute and second are joined without padding. For example,
-        ' hour 9, minute 5 and second 7 give the year followed by "957". This value is written as
-        ' TIM on the expense row and on every ledger row of the same save. The delete handler
-        ' finds all of them by sarfasl plus TIM.
-        tim = year & hour & min & sec
+        month = Now.Month.ToString("00")
+        day = Now.Day.ToString("00")
+        hour = Now.Hour.ToString("00")
+        min = Now.Minute.ToString("00")
+        sec = Now.Second.ToString("00")
+        ' The year, month, day, hour, minute and second are joined, each part but the year padded
+        ' to two digits. For example, 9:05:07 on 3 February 2024 gives "20240203090507". This
+        ' value is written as TIM on the expense row and on every ledger row of the same save.
+        ' The delete handler finds all of them by sarfasl plus TIM.
+        tim = year & month & day & hour & min & sec
 
         Dim sanad_id As Integer
         sanad_id = 0
@@ -623,6 +625,7 @@ Public Class hazine_ha
         Catch ex As Exception
                 MessageBox.Show("2011" & msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
             con.Close()
+            Exit Sub
         End Try
 
             ' A direct withdrawal from the building account writes only the building-level ledger
@@ -804,7 +807,7 @@ Public Class hazine_ha
 
         mybuton = MsgBox("آیا مایل به حذف اطلاعات سرفصل " & DataGridView2.Item(1, row_index).Value & " مورخ " & DataGridView2.Item(2, row_index).Value & " میباشید؟ ", MsgBoxStyle.OkCancel, msg_str.title_msg_buzz)
         If mybuton = MsgBoxResult.Ok Then
-
+            Try
             Dim ds As New DataSet
             Dim cmd As New OleDbCommand
             Dim da As New OleDbDataAdapter
@@ -836,7 +839,10 @@ Public Class hazine_ha
             MessageBox.Show(msg_str.del_ok, msg_str.title_msg_info)
 
             load_hazine_ha()
-
+            Catch ex As Exception
+                MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
+                con.Close()
+            End Try
         End If
     End Sub
 
@@ -860,7 +866,9 @@ Public Class hazine_ha
         Next
         Try
             ' This checks every unit and recalculates at once. Button6 only unchecks units and
-            ' zeroes shares, without recalculating.
+            ' zeroes shares, without recalculating. A calculation disabled the button, and
+            ' PerformClick does nothing on a disabled button.
+            btn_mohasebe.Enabled = True
             btn_mohasebe.PerformClick()
         Catch ex As Exception
 

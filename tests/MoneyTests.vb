@@ -115,11 +115,13 @@ Public Class MoneyTests
         Assert.Equal(2, h.DataGridView1.RowCount)
         h.txt_mablagh.Text = "1000001"   ' the odd rial goes to one unit
         h.btn_mohasebe.PerformClick()
+        h.Button5.PerformClick()   ' select-all recalculates after a calculation
         h.txt_tozihat.Text = "رنگ راه پله"
         h.txt_sh_fish.Text = "-"
         h.ComboBox1.SelectedIndex = 1
         Answer(Sub() h.Button3.PerformClick())
         Dim tim = Rows("SELECT TIM FROM tbl_hazine").Rows(0)(0)
+        Assert.StartsWith(Date.Now.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture), CStr(tim))
         Assert.Equal({"رنگ", 1000001L, "رنگ راه پله", "-"}, Rows("SELECT sarfasl, mablagh, tozihat, sh_fish FROM tbl_hazine").Rows(0).ItemArray)
         Dim r = Rows("SELECT vahed_id, hazine, TIM FROM Tbl_cardex WHERE sarfasl = 'رنگ' ORDER BY id")
         Assert.Equal(3, r.Rows.Count)
@@ -143,10 +145,11 @@ Public Class MoneyTests
         SeedHeadings()
         m.ToolStripMenuItem2.PerformClick()
         Dim h = MyProject.Forms.hazine_ha
+        Dim amount = "1000000"
         Dim shares = Function(heading As Integer)
                          h.Button1.PerformClick()
                          ClickCell(MyProject.Forms.sarfasl_search.DataGridView1, 1, heading)
-                         h.txt_mablagh.Text = "1000000"
+                         h.txt_mablagh.Text = amount
                          h.btn_mohasebe.PerformClick()
                          Return String.Join(" ", Enumerable.Range(0, h.DataGridView1.RowCount).Select(Function(i) h.DataGridView1(13, i).Value))
                      End Function
@@ -163,6 +166,8 @@ Public Class MoneyTests
         Dim r = Rows("SELECT vahed_id, sarfasl, hazine, sh_fish FROM Tbl_cardex")
         Assert.Equal(1, r.Rows.Count)
         Assert.Equal({999999L, "بیمه", 1000000L, "55"}, r.Rows(0).ItemArray)
+        amount = "3000000000"   ' above Integer's range
+        Assert.Equal("1200000000 1800000000 0", shares(1))
     End Sub
 
     <Fact>

@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 
 Public Class jalasat
     Dim con As New OleDbConnection
+    Private edit_id As Object
 
 #Region "connect"
     '-----------------------------------------------
@@ -169,7 +170,7 @@ Public Class jalasat
             cmd.Parameters.Add("@tozih", OleDbType.WChar).Value = Me.txt_tozihat.Text.ToString
             cmd.Parameters.Add("@soratjalse", OleDbType.WChar).Value = Me.RichTextBox1.Text.ToString
 
-            cmd.Parameters.Add("@id", OleDbType.WChar).Value = DataGridView1.Item(0, rows_index).Value
+            cmd.Parameters.Add("@id", OleDbType.WChar).Value = edit_id
             connect()
             cmd.Connection = con
             con.Open()
@@ -203,6 +204,7 @@ Public Class jalasat
 
             txt_date.Text = Me.DataGridView1.Item(1, rows_index).Value
             txt_tozihat.Text = Me.DataGridView1.Item(2, rows_index).Value
+            edit_id = Me.DataGridView1.Item(0, rows_index).Value
 
             '----------------------------------------------
             Try

@@ -6,6 +6,7 @@ Public Class reminder
         con.ConnectionString = connectiondb.con_str
     End Sub
     Public Sub load_data()
+        Try
         Dim ds As New DataSet
         Dim cmd As New OleDbCommand
         Dim da As New OleDbDataAdapter
@@ -49,6 +50,10 @@ Public Class reminder
 
             End If
         Next
+        Catch ex As Exception
+            MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_info)
+            con.Close()
+        End Try
     End Sub
     Private Sub reminder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = main.Icon

@@ -223,6 +223,17 @@ Public Class DefinitionsTests
         ClickCell(form.DataGridView1, 1, 0, True)
         Answer(Sub() form.btn_del.PerformClick())
         Assert.Equal(0, Rows("SELECT * FROM tbl_jalasat").Rows.Count)
+
+        ' A single click on another row after the double-click leaves the loaded meeting the one edited.
+        form.RichTextBox1.Text = "اول"
+        Answer(Sub() form.btn_save.PerformClick())
+        form.RichTextBox1.Text = "دوم"
+        Answer(Sub() form.btn_save.PerformClick())
+        ClickCell(form.DataGridView1, 1, 0, True)
+        ClickCell(form.DataGridView1, 1, 1)
+        form.RichTextBox1.Text = "سوم"
+        Answer(Sub() form.btn_edit.PerformClick())
+        Assert.Equal({"سوم", "دوم"}, Rows("SELECT soratjalse FROM tbl_jalasat ORDER BY id").Rows.Cast(Of DataRow).Select(Function(x) x(0)))
     End Sub
 
     <Fact>

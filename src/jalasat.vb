@@ -155,8 +155,6 @@ Public Class jalasat
     '----------------------------------------------
     Private Sub btn_edit_Click(sender As System.Object, e As System.EventArgs) Handles btn_edit.Click
         Try
-            Dim rows_index = Me.DataGridView1.CurrentRow.Index
-
             Dim ds As New DataSet
             Dim cmd As New OleDbCommand
             Dim da As New OleDbDataAdapter
